@@ -1,0 +1,4 @@
+Partial Public Class JeopardyEdit
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class JeopardyEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdPicQ1C2 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA5C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ5C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA4C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ4C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA3C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA2C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ2C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA1C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ1C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA5C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ5C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA4C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ4C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA3C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ3C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA2C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ2C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA1C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ1C4 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA5C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ5C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA4C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ4C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA3C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ3C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA2C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ2C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA1C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ1C5 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA5C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ5C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA4C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ4C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA3C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ3C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA2C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ2C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA1C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ1C6 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ3C3 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA1C7 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicQ1C7 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA4C2 As System.Windows.Forms.Button
+    Friend WithEvents cmdPicA3C2 As System.Windows.Forms.Button
+End Class
