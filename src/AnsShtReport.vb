@@ -14,7 +14,7 @@ Public Class AnsShtReport
     ''' </summary>
     Private Sub AnsShtReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error GoTo ErrorHandler
-        Dim rpt As New AnsSheet
+        Dim rpt As New AnswerSht
         Dim rds As New AnsSheetData
         Dim adp As New System.Data.OleDb.OleDbDataAdapter
         Dim cmd As New System.Data.OleDb.OleDbCommand

@@ -58,7 +58,7 @@ Public Class clsTeam
     ''' the getter ignores bolAdd. For example, a score of 300 set with bolAdd False and Value 100
     ''' becomes 200. Setting the same value twice changes the score twice.
     ''' </summary>
-    Public Shared Property TeamScore(ByVal bytIndex As Byte, ByVal bolAdd As Boolean) As Decimal
+    Public Shared Property TeamScore(ByVal bytIndex As Byte, Optional ByVal bolAdd As Boolean = True) As Decimal
         Get
             Return m_TeamScore(bytIndex)
         End Get

@@ -6,13 +6,13 @@ Module modUtilities
         Dim sFile As String
         ' The data file is looked up in the current working directory, not the program's folder,
         ' so anything that changes the current directory also changes which Data.dat is opened.
-        sFile = System.IO.Directory.GetCurrentDirectory() & "\Data.dat"
+        sFile = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "Data.dat"
         ' This uses the Jet 4.0 OLE DB provider, which only runs as a 32-bit process.
         DataConnection = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source=" & sFile & ";"
     End Function
     Public Function Data_Path() As String
         Dim sFile As String
-        sFile = System.IO.Directory.GetCurrentDirectory() & "\Data.dat"
+        sFile = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "Data.dat"
         Return sFile
     End Function
 
@@ -24,18 +24,18 @@ Module modUtilities
         ' "C:\Game\". The report is then looked for one folder up, which assumes the program runs
         ' from a folder with a three-letter name.
         sSub = sReport.Substring(0, sReport.Length - 3)
-        Return sSub & "\AnswerSht.rpt"
+        Return sSub & System.IO.Path.DirectorySeparatorChar & "AnswerSht.rpt"
     End Function
     Public Function Pic_Path() As String
 
-        ' The trailing backslash lets callers append a file name directly.
-        Return System.IO.Directory.GetCurrentDirectory() & "\Pictures\"
+        ' The trailing separator lets callers append a file name directly.
+        Return System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "Pictures" & System.IO.Path.DirectorySeparatorChar
 
     End Function
     Public Function Doc_Path() As String
 
-        ' The trailing backslash lets callers append a document name directly.
-        Return System.IO.Directory.GetCurrentDirectory() & "\Tutorial\"
+        ' The trailing separator lets callers append a document name directly.
+        Return System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "Tutorial" & System.IO.Path.DirectorySeparatorChar
 
     End Function
 
@@ -44,9 +44,9 @@ Module modUtilities
         ' The comparison is exact and case-sensitive. Any value other than "Left", including
         ' Nothing, gives the right icon.
         If strArrow = "Left" Then
-            Return System.IO.Directory.GetCurrentDirectory() & "\Left.ico"
+            Return System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "Left.ico"
         Else
-            Return System.IO.Directory.GetCurrentDirectory() & "\Right.ico"
+            Return System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "Right.ico"
         End If
 
     End Function

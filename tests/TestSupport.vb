@@ -1,0 +1,95 @@
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Every test runs in a new run folder: a fresh Data.dat made from the shipped schema, the icons,
+''' Tutorial/ and an empty Pictures/, as the program finds them in its current directory.
+''' </summary>
+Public MustInherit Class RunFolderTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String
+    Private ReadOnly m_OldDirectory As String
+
+    Protected Sub New()
+        Dim binFolder As String = AppDomain.CurrentDomain.BaseDirectory
+        Folder = IO.Path.Combine(IO.Path.GetTempPath(), "JeopardyTut." & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Pictures"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Tutorial"))
+        For Each name As String In {"Left.ico", "Right.ico"}
+            IO.File.Copy(IO.Path.Combine(binFolder, name), IO.Path.Combine(Folder, name))
+        Next
+        If IO.Directory.Exists(IO.Path.Combine(binFolder, "Tutorial")) Then
+            For Each file As String In IO.Directory.GetFiles(IO.Path.Combine(binFolder, "Tutorial"))
+                IO.File.Copy(file, IO.Path.Combine(Folder, "Tutorial", IO.Path.GetFileName(file)))
+            Next
+        End If
+        Execute(IO.File.ReadAllText(IO.Path.Combine(binFolder, "Data.sql")))
+        m_OldDirectory = Environment.CurrentDirectory
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    ''' <summary>Runs SQL on Data.dat; the parameters are @p0, @p1, ...</summary>
+    Protected Function Execute(ByVal sql As String, ParamArray ByVal values() As Object) As DataTable
+        Using db As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "Data.dat")), cmd As New SqliteCommand(sql, db)
+            db.Open()
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim table As New DataTable
+            Using reader As SqliteDataReader = cmd.ExecuteReader()
+                table.Load(reader)
+            End Using
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Stores a subject as the editor writes it: 31 rows per part (rows 1-31 of part a, 32-62 of
+    ''' part b), five values per category and the final question in category 7. Category c's title
+    ''' is "Cat c" plus the part, question s of it reads "Q c.s" plus the part, its answer "A c.s".
+    ''' </summary>
+    Protected Function AddSubject(ByVal title As String, Optional ByVal twoPart As Boolean = False) As Long
+        Dim id As Long = CLng(Execute("INSERT INTO tblSubjectName (txtSubjectName, chkTwoPart) VALUES (@p0, @p1); SELECT last_insert_rowid()", title, twoPart).Rows(0)(0))
+        For Each part As String In If(twoPart, {"a", "b"}, {"a"})
+            For row As Integer = 1 To 31
+                Dim cat As Integer = If(row = 31, 7, (row - 1) \ 5 + 1)
+                Dim sort As Integer = If(row = 31, 1, (row - 1) Mod 5 + 1)
+                Execute("INSERT INTO tblCatagories (lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, curQuestValue, memQuestion, memAnswer, chkDouble) " &
+                        "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, 0)",
+                        If(part = "a", row, row + 31), id, part, sort, id & "Cat0" & cat, "Cat " & cat & part,
+                        If(row = 31, CObj(DBNull.Value), sort * If(part = "a", 100, 1000)), "Q " & cat & "." & sort & part, "A " & cat & "." & sort & part)
+            Next
+        Next
+        Return id
+    End Function
+
+    Protected Shared Function Texts(ByVal items As IEnumerable) As String()
+        Return items.Cast(Of Object)().Select(Function(item) CStr(item)).ToArray()
+    End Function
+
+    ''' <summary>Lets the forms handle their pending events.</summary>
+    Protected Shared Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Protected Shared Function OpenForm(Of T As Form)() As T
+        Pump()
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            frm.Dispose()
+        Next
+        Pump()
+        Environment.CurrentDirectory = m_OldDirectory
+        Try
+            IO.Directory.Delete(Folder, True)
+        Catch ex As IO.IOException
+        End Try
+    End Sub
+End Class
