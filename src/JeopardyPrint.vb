@@ -63,6 +63,7 @@ Main_Load_err:
 
     Private Sub JeopardyPrint_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         If bolExitMain Then
+            clsTeam.ReportEntry = False
             Dim frmMain As New JeopardyMain
             frmMain.Show()
         End If
@@ -140,8 +141,6 @@ Continue_Print_err:
     Private Function Cancel_Jeopardy() As Boolean
         ' Get out of jeopardy
         On Error GoTo popmenu_err
-        Dim frmMain As New JeopardyMain
-        frmMain.Show()
         Me.Close()
         Cancel_Jeopardy = True
         Exit Function
