@@ -8,7 +8,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Friend ReadOnly Db As SqliteConnection
 
-        ' Left closed, as OleDb's is: the adapter opens it for each Fill or Update and closes it again.
+        ' Left closed, as OleDb's is: Fill and Update open it and close it again.
         Public Sub New(ByVal connectionString As String)
             Db = Global.JeopardyTut.JetSql.Connect(connectionString)
             Db.Close()
@@ -17,8 +17,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
         Friend ReadOnly Command As New SqliteCommand
-        Private m_Connection As OleDbConnection
-        Private m_CommandText As String
 
         Public Sub New()
         End Sub
@@ -28,22 +26,14 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        Public Property Connection As OleDbConnection
-            Get
-                Return m_Connection
-            End Get
+        Public WriteOnly Property Connection As OleDbConnection
             Set(ByVal value As OleDbConnection)
-                m_Connection = value
                 Command.Connection = value.Db
             End Set
         End Property
 
-        Public Property CommandText As String
-            Get
-                Return m_CommandText
-            End Get
+        Public WriteOnly Property CommandText As String
             Set(ByVal value As String)
-                m_CommandText = value
                 Command.CommandText = Global.JeopardyTut.JetSql.Translate(value)
             End Set
         End Property
@@ -51,14 +41,9 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataAdapter
         Friend ReadOnly Adapter As New SqliteDataAdapter
-        Private m_SelectCommand As OleDbCommand
 
-        Public Property SelectCommand As OleDbCommand
-            Get
-                Return m_SelectCommand
-            End Get
+        Public WriteOnly Property SelectCommand As OleDbCommand
             Set(ByVal value As OleDbCommand)
-                m_SelectCommand = value
                 Adapter.SelectCommand = value.Command
             End Set
         End Property
