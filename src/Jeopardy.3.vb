@@ -19,7 +19,7 @@ Partial Public Class Jeopardy
         Dim i As Byte
         ' Scores for all four slots are cleared even when fewer teams play.
         For i = 1 To 4
-            clsTeam.TeamScore(i, True) = 0
+            clsTeam.TeamScore(i, False) = clsTeam.TeamScore(i)
         Next i
         '
         'Acquire the Catagory ID from the main form and load related row...
@@ -95,28 +95,28 @@ Partial Public Class Jeopardy
         '
         'Open the catagories for the first part of the game...
         Select Case lngSubjectID
-            ' The number of leading txtCatID characters compared grows with the subject ID's
-            ' range: one character under 9, two under 99, and so on. IDs of 9999 or more match no
+            ' The number of leading txtCatID characters compared is the subject ID's digit count:
+            ' one character under 10, two under 100, and so on. IDs of 10000 or more match no
             ' case and open no recordset.
-            Case Is < 9
+            Case Is < 10
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
                     " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],1) = '" & lngSubjectID.ToString & _
                     "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-            Case Is < 99
+            Case Is < 100
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
                     " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],2) = '" & lngSubjectID.ToString & _
                     "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-            Case Is < 999
+            Case Is < 1000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
                     " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],3) = '" & lngSubjectID.ToString & _
                     "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-            Case Is < 9999
+            Case Is < 10000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
@@ -361,25 +361,25 @@ ErrorHandler:
         rst = New Recordset
         rst.CursorLocation = CursorLocationEnum.adUseClient
         Select Case lngSubjectID
-            Case Is < 9
+            Case Is < 10
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
                     " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],1) = '" & lngSubjectID.ToString & _
                     "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-            Case Is < 99
+            Case Is < 100
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
                     " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],2) = '" & lngSubjectID.ToString & _
                     "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-            Case Is < 999
+            Case Is < 1000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
                     " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],3) = '" & lngSubjectID.ToString & _
                     "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
-            Case Is < 9999
+            Case Is < 10000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _

@@ -16,8 +16,8 @@ Public Class JeopardyOptions
     ''' </summary>
     Private bolContinue As Boolean
     ''' <summary>
-    ''' Stays True unless a game form has been opened, so closing this form any other way brings the
-    ''' main menu back.
+    ''' Stays True unless a game form or the main menu has been opened, so closing this form any other
+    ''' way brings the main menu back.
     ''' </summary>
     Private bolExitMain As Boolean
     Private bolLoaded As Boolean
@@ -353,6 +353,7 @@ ErrorHandler:
         On Error GoTo ErrorHandler
         Dim frm As JeopardyMain = New JeopardyMain
         frm.Show()
+        bolExitMain = False
         Me.Close()
 
         Return True

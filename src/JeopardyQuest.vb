@@ -357,7 +357,7 @@ ErrorHandler:
         cmdReturn.Enabled = True
 
         'display the new score in the correct team label on the main jeop form
-        JeopardyOptions.frmJeopardy.lblTeam01.Text = String.Concat(clsTeam.TeamMember(1), vbNewLine, "$", clsTeam.TeamScore(1, True))
+        JeopardyOptions.frmJeopardy.lblTeam01.Text = String.Concat(clsTeam.TeamMember(1), vbNewLine, "$", CStr(clsTeam.TeamScore(1, True)))
         'Refresh the form so it updates
         JeopardyOptions.frmJeopardy.Refresh()
     End Sub
@@ -384,7 +384,7 @@ ErrorHandler:
 
         ' The label shows the name, a line break, then $ and the total, so a total of 400 gives
         ' the name over "$400".
-        JeopardyOptions.frmJeopardy.lblTeam01.Text = String.Concat(clsTeam.TeamMember(1), vbNewLine, "$", clsTeam.TeamScore(1, True))
+        JeopardyOptions.frmJeopardy.lblTeam01.Text = String.Concat(clsTeam.TeamMember(1), vbNewLine, "$", CStr(clsTeam.TeamScore(1, True)))
         JeopardyOptions.frmJeopardy.Refresh()
 
         'check to see if we have an answer (if all buttons answered)
@@ -426,7 +426,7 @@ ErrorHandler:
         cmdReturn.Enabled = True
 
         'display the new score in the correct team label on the main jeop form
-        JeopardyOptions.frmJeopardy.lblTeam02.Text = String.Concat(clsTeam.TeamMember(2), vbNewLine, "$", clsTeam.TeamScore(2, True))
+        JeopardyOptions.frmJeopardy.lblTeam02.Text = String.Concat(clsTeam.TeamMember(2), vbNewLine, "$", CStr(clsTeam.TeamScore(2, True)))
         'Refresh the form so it updates
         JeopardyOptions.frmJeopardy.Refresh()
     End Sub
@@ -447,7 +447,7 @@ ErrorHandler:
         cmdReturn.Visible = True
         cmdReturn.Enabled = True
 
-        JeopardyOptions.frmJeopardy.lblTeam02.Text = String.Concat(clsTeam.TeamMember(2), vbNewLine, "$", clsTeam.TeamScore(2, True))
+        JeopardyOptions.frmJeopardy.lblTeam02.Text = String.Concat(clsTeam.TeamMember(2), vbNewLine, "$", CStr(clsTeam.TeamScore(2, True)))
         JeopardyOptions.frmJeopardy.Refresh()
 
         'check to see if we have an answer (if all buttons answered)
@@ -489,7 +489,7 @@ ErrorHandler:
         cmdReturn.Enabled = True
 
         'display the new score in the correct team label on the main jeop form
-        JeopardyOptions.frmJeopardy.lblTeam03.Text = String.Concat(clsTeam.TeamMember(3), vbNewLine, "$", clsTeam.TeamScore(3, True))
+        JeopardyOptions.frmJeopardy.lblTeam03.Text = String.Concat(clsTeam.TeamMember(3), vbNewLine, "$", CStr(clsTeam.TeamScore(3, True)))
         'Refresh the form so it updates
         JeopardyOptions.frmJeopardy.Refresh()
     End Sub
@@ -510,7 +510,7 @@ ErrorHandler:
         cmdReturn.Visible = True
         cmdReturn.Enabled = True
 
-        JeopardyOptions.frmJeopardy.lblTeam03.Text = String.Concat(clsTeam.TeamMember(3), vbNewLine, "$", clsTeam.TeamScore(3, True))
+        JeopardyOptions.frmJeopardy.lblTeam03.Text = String.Concat(clsTeam.TeamMember(3), vbNewLine, "$", CStr(clsTeam.TeamScore(3, True)))
         JeopardyOptions.frmJeopardy.Refresh()
 
         'check to see if we have an answer (if all buttons answered)
@@ -552,7 +552,7 @@ ErrorHandler:
         cmdReturn.Enabled = True
 
         'display the new score in the correct team label on the main jeop form
-        JeopardyOptions.frmJeopardy.lblTeam04.Text = String.Concat(clsTeam.TeamMember(4), vbNewLine, "$", clsTeam.TeamScore(4, True))
+        JeopardyOptions.frmJeopardy.lblTeam04.Text = String.Concat(clsTeam.TeamMember(4), vbNewLine, "$", CStr(clsTeam.TeamScore(4, True)))
         'Refresh the form so it updates
         JeopardyOptions.frmJeopardy.Refresh()
     End Sub
@@ -573,7 +573,7 @@ ErrorHandler:
         cmdReturn.Visible = True
         cmdReturn.Enabled = True
 
-        JeopardyOptions.frmJeopardy.lblTeam04.Text = String.Concat(clsTeam.TeamMember(4), vbNewLine, "$", clsTeam.TeamScore(4, True))
+        JeopardyOptions.frmJeopardy.lblTeam04.Text = String.Concat(clsTeam.TeamMember(4), vbNewLine, "$", CStr(clsTeam.TeamScore(4, True)))
         JeopardyOptions.frmJeopardy.Refresh()
 
         'check to see if we have an answer (if all buttons answered)

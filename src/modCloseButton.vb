@@ -20,7 +20,13 @@ Module modCloseButton
         Dim nPos As Integer
 
         'Call GetSystemMenu()
-        hSysMenu = GetSystemMenu(frm.Handle, 0)
+        Try
+            hSysMenu = GetSystemMenu(frm.Handle, 0)
+        Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+            'No user32 here, so the form drops its own close box
+            frm.ControlBox = False
+            Exit Sub
+        End Try
 
         'If GetSystemMenu() was successful, Proceed
         If Not hSysMenu.Equals(IntPtr.Zero) Then
