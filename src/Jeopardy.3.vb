@@ -273,7 +273,13 @@ ErrorHandler:
         Resume Leave
     End Function
     '
-    Private Sub Jeopardy_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub Tile_Played(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' A question has closed and its tile is counted, so the last tile moves the game on by
+        ' itself. A daily double is still open: its question does this when it closes.
+        If Not bolDouble Then Jeopardy_Activated(sender, e)
+    End Sub
+    '
+    Friend Sub Jeopardy_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Work happens only when bolToggle is True. Clearing it keeps a later activation from
         ' reloading the same board again.
         If bolToggle Then
@@ -311,7 +317,7 @@ ErrorHandler:
         Dim bolLast As Boolean = False
         Dim bolFinal_Jeop As Boolean
         Dim strCatID As String
-        ' rst must still be the open round-one recordset from Jeopardy_Load. If it is closed,
+        ' rst must still be the open recordset of the round just played. If it is closed,
         ' MoveLast raises and the handler skips the whole reload.
         With rst   'should already be open...
             .MoveLast()
@@ -350,10 +356,9 @@ ErrorHandler:
         rst.Close()
         '
         If bolLast Then 'happens when the last question... the Final Jeopardy...
-            ' ShowDialog blocks, so the board is hidden only after the final dialog closes.
+            ' The board stays up behind the final and shows the winners after it.
             If bolFinalJeop Then
                 bolFinal_Jeop = Final_Jeopardy()
-                Me.Hide()
                 Exit Sub
             End If
         End If
@@ -390,14 +395,7 @@ ErrorHandler:
             ' Round two has no rows: go to the final if one was found in this round, else end the
             ' game.
             If .EOF And .BOF Then
-                ' The saved final question is copied into clsTeam before the modal dialog opens.
                 If bolLast Then
-                    'Place the last question as the Final Jeopardy...
-                    clsTeam.Catagory = strCatagory
-                    clsTeam.Question = strQuestion
-                    clsTeam.Answer = strAnswer
-                    clsTeam.QuestOle = oleQuestion
-                    clsTeam.AnsOle = oleAnswer
                     bolFinal_Jeop = Final_Jeopardy()
                     Exit Sub
                 Else
@@ -410,15 +408,17 @@ ErrorHandler:
                 ' True means round two has fewer than 30 rows, so the saved final question is used
                 ' in its place.
                 If bolDone Then
-                    'Place the last question as the Final Jeopardy...
-                    clsTeam.Catagory = strCatagory
-                    clsTeam.Question = strQuestion
-                    clsTeam.Answer = strAnswer
-                    clsTeam.QuestOle = oleQuestion
-                    clsTeam.AnsOle = oleAnswer
                     bolFinal_Jeop = Final_Jeopardy()
                     Exit Sub
                 End If
+                'Round two is played on the same tiles, counted again from none.
+                strPhase = "b"
+                intQuestCount = 0
+                For Each pnl As Control In Me.Controls
+                    For Each ctl As Control In pnl.Controls
+                        ctl.Enabled = True
+                    Next
+                Next
             End If
         End With
 Leave:
@@ -429,9 +429,15 @@ ErrorHandler:
     End Sub
     '
     Private Function Final_Jeopardy() As Boolean
-        ' Shows the final-question dialog modally. Returns True only when showing it raised an
-        ' error.
+        ' Copies the saved final question into clsTeam and shows the final-question dialog
+        ' modally. Returns True only when showing it raised an error.
         On Error GoTo ErrorHandler
+        'Place the last question as the Final Jeopardy...
+        clsTeam.Catagory = strCatagory
+        clsTeam.Question = strQuestion
+        clsTeam.Answer = strAnswer
+        clsTeam.QuestOle = oleQuestion
+        clsTeam.AnsOle = oleAnswer
         Dim frm As New JeopardyFinal
         ' ShowDialog blocks until the final dialog closes.
         frm.ShowDialog()

@@ -55,7 +55,12 @@ Partial Public Class Jeopardy
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-
+        'Each tile's own handler runs first, so Tile_Played sees the tile counted.
+        For Each pnl As Control In Me.Controls
+            For Each tile As Control In pnl.Controls
+                If TypeOf tile Is Button Then AddHandler tile.Click, AddressOf Tile_Played
+            Next
+        Next
     End Sub
 
     'Form overrides dispose to clean up the component list.

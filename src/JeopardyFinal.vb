@@ -135,8 +135,8 @@ Public Class JeopardyFinal
 				If curTeam01 <= 0 Then
 					curWager01.Visible = False
 					intComplete = intComplete + 1
-					cmdCorrect02.Visible = False
-					cmdWrong02.Visible = False
+					cmdCorrect01.Visible = False
+					cmdWrong01.Visible = False
 				End If
 				cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & curTeam01.ToString
 				
@@ -212,31 +212,20 @@ LoadErr:
 			oleQuest.Image = System.Drawing.Image.FromFile(strQuestPic)
 		End If
 		
-		Select Case intCount
-			Case 2
-				cmdCorrect01.Visible = True
-				cmdWrong01.Visible = True
-				cmdCorrect02.Visible = True
-				cmdWrong02.Visible = True
-			Case 3
-				cmdCorrect01.Visible = True
-				cmdWrong01.Visible = True
-				cmdCorrect02.Visible = True
-				cmdWrong02.Visible = True
-				cmdCorrect03.Visible = True
-				cmdWrong03.Visible = True
-			Case 4
-				cmdCorrect01.Visible = True
-				cmdWrong01.Visible = True
-				cmdCorrect02.Visible = True
-				cmdWrong02.Visible = True
-				cmdCorrect03.Visible = True
-				cmdWrong03.Visible = True
-				cmdCorrect04.Visible = True
-				cmdWrong04.Visible = True
-		End Select
+		' Only teams that had money to wager are marked; the others were counted complete at Load,
+		' and slots past the team count hold 0.
+		cmdCorrect01.Visible = curTeam01 > 0
+		cmdWrong01.Visible = curTeam01 > 0
+		cmdCorrect02.Visible = curTeam02 > 0
+		cmdWrong02.Visible = curTeam02 > 0
+		cmdCorrect03.Visible = curTeam03 > 0
+		cmdWrong03.Visible = curTeam03 > 0
+		cmdCorrect04.Visible = curTeam04 > 0
+		cmdWrong04.Visible = curTeam04 > 0
 		curWager01.Focus()
 		cmdViewQuest.Visible = False
+		' With no team left to mark, the game is over as soon as the question is seen.
+		If intComplete = intCount Then Game_Over()
 ViewExit: 
 		Exit Sub
 ViewErr: 
@@ -308,7 +297,7 @@ ViewErr:
 		' The second argument is True in the Correct handlers and False in the Wrong handlers, and
 		' the wager is passed as the value.
 		clsTeam.TeamScore(1, True) = curWage01
-		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & "$" & curTeam01.ToString
+		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1))
 		intComplete = intComplete + 1
 		' Game_Over runs on the mark that brings the count up to the number of teams. The
 		' main-board label is then updated from the stored score.
@@ -322,7 +311,7 @@ ViewErr:
 		cmdWrong02.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(2, True) = curWage02
-		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & curTeam02.ToString
+		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect02.Enabled = False
@@ -335,7 +324,7 @@ ViewErr:
 		cmdWrong03.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(3, True) = curWage03
-		cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & curTeam03.ToString
+		cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect03.Enabled = False
@@ -347,7 +336,7 @@ ViewErr:
 		cmdWrong04.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(4, True) = curWage04
-		cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & curTeam04.ToString
+		cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect04.Enabled = False
@@ -359,7 +348,7 @@ ViewErr:
 		cmdCorrect01.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(1, False) = curWage01
-		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & curTeam01.ToString
+		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(1))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong01.Enabled = False
@@ -371,7 +360,7 @@ ViewErr:
 		cmdCorrect02.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(2, False) = curWage02
-		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & curTeam02.ToString
+		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong02.Enabled = False
@@ -383,7 +372,7 @@ ViewErr:
 		cmdCorrect03.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(3, False) = curWage03
-		cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & curTeam03.ToString
+		cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong03.Enabled = False
@@ -395,7 +384,7 @@ ViewErr:
 		cmdCorrect04.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(4, False) = curWage04
-		cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & curTeam04.ToString
+		cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong04.Enabled = False
@@ -425,9 +414,9 @@ ViewErr:
 		End If
 	End Sub
 	''' <summary>
-	''' Runs once every team has been marked. It finds the highest score, marks every team that
-	''' matches it as a winner, shows Won or Lost under each team and highlights the winners on the
-	''' main board.
+	''' Runs once every team has been marked, or at View Question when no team can be marked. It
+	''' finds the highest score, marks every team that matches it as a winner, shows Won or Lost
+	''' under each team and highlights the winners on the main board.
 	''' </summary>
 	Private Sub Game_Over()
 		Dim intWinner As Byte
@@ -452,8 +441,8 @@ ViewErr:
 		' every score is below zero, no team equals it, intWinner stays 0 and no main-board label
 		' gets focus.
 		curHighScore = 0
-		curScores(1) = curTeam01
-		curScores(2) = curTeam02
+		curScores(1) = clsTeam.TeamScore(1)
+		curScores(2) = clsTeam.TeamScore(2)
 		Select Case intCount
 			'Select Case statement to compare the team scores
 			Case 2
@@ -473,7 +462,7 @@ ViewErr:
 					End If
 				Next 
 			Case 3
-				curScores(3) = curTeam03
+				curScores(3) = clsTeam.TeamScore(3)
 				For i = 1 To 3
 					If curScores(i) > curHighScore Then
 						curHighScore = curScores(i)
@@ -487,8 +476,8 @@ ViewErr:
 					End If
 				Next 
 			Case 4
-				curScores(3) = curTeam03
-				curScores(4) = curTeam04
+				curScores(3) = clsTeam.TeamScore(3)
+				curScores(4) = clsTeam.TeamScore(4)
 				For i = 1 To 4
 					If curScores(i) > curHighScore Then
 						curHighScore = curScores(i)

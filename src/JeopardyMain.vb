@@ -225,13 +225,14 @@ Err_Handler:
         Dim bolTie As Boolean = False
         Dim intCount As Integer
         Dim intWinners(4) As Decimal
+        Dim curWinnings(4) As Decimal
 
         For intCount = 0 To 4
             clsTeam.TeamWinners(intCount) = 0
             intWinners(intCount) = 0
+            curWinnings(intCount) = clsTeam.TeamScore(intCount)
         Next
 
-        Dim curWinnings(4) As Decimal
         Dim curWinner As Decimal = 0
 
         ' Only team counts of 2, 3 and 4 are compared; any other count leaves every winner total
@@ -247,15 +248,17 @@ Err_Handler:
                     If curWinnings(intCount) > curWinner Then
                         curWinner = curWinnings(intCount)
                         bytWinner = intCount
-                        intWinners(intCount) = curWinner
+                        clsTeam.TeamWinners(intCount) = curWinner
                     End If
                 Next
                 'If tied then assign the same total.
                 For intCount = 1 To 2
                     If curWinnings(intCount) = curWinner Then
                         If bytWinner <> intCount Then
-                            intWinners(intCount) = curWinner
+                            clsTeam.TeamWinners(intCount) = curWinner
                         End If
+                    Else
+                        clsTeam.TeamWinners(intCount) = 0
                     End If
                 Next
 
@@ -265,15 +268,17 @@ Err_Handler:
                     If curWinnings(intCount) > curWinner Then
                         curWinner = curWinnings(intCount)
                         bytWinner = intCount
-                        intWinners(intCount) = curWinner
+                        clsTeam.TeamWinners(intCount) = curWinner
                     End If
                 Next
                 'If tied then assign the same total.
                 For intCount = 1 To 3
                     If curWinnings(intCount) = curWinner Then
                         If bytWinner <> intCount Then
-                            intWinners(intCount) = curWinner
+                            clsTeam.TeamWinners(intCount) = curWinner
                         End If
+                    Else
+                        clsTeam.TeamWinners(intCount) = 0
                     End If
                 Next
 
@@ -317,20 +322,22 @@ Err_Handler:
 
             intWinners(intCount) = clsTeam.TeamWinners(intCount)
 
-            Select Case intCount
-                Case 1
-                    Me.lblTeam01.BackColor = Color.Yellow
-                    Me.lblTeam01.ForeColor = Color.Black
-                Case 2
-                    Me.lblTeam02.BackColor = Color.Yellow
-                    Me.lblTeam02.ForeColor = Color.Black
-                Case 3
-                    Me.lblTeam03.BackColor = Color.Yellow
-                    Me.lblTeam03.ForeColor = Color.Black
-                Case 4
-                    Me.lblTeam04.BackColor = Color.Yellow
-                    Me.lblTeam04.ForeColor = Color.Black
-            End Select
+            If intWinners(intCount) > 0 Then
+                Select Case intCount
+                    Case 1
+                        Me.lblTeam01.BackColor = Color.Yellow
+                        Me.lblTeam01.ForeColor = Color.Black
+                    Case 2
+                        Me.lblTeam02.BackColor = Color.Yellow
+                        Me.lblTeam02.ForeColor = Color.Black
+                    Case 3
+                        Me.lblTeam03.BackColor = Color.Yellow
+                        Me.lblTeam03.ForeColor = Color.Black
+                    Case 4
+                        Me.lblTeam04.BackColor = Color.Yellow
+                        Me.lblTeam04.ForeColor = Color.Black
+                End Select
+            End If
         Next
 
     End Sub

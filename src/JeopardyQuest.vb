@@ -247,6 +247,8 @@ ErrorHandler:
     Private Sub JeopardyQuest_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         'Return access to the forms options 
         clsTeam.JeopOptLocked = False
+        'A daily double's tile was counted when it opened, so the board may move on now
+        If bolDouble Then JeopardyOptions.frmJeopardy.BeginInvoke(New EventHandler(AddressOf JeopardyOptions.frmJeopardy.Jeopardy_Activated), Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>

@@ -56,7 +56,16 @@ Public MustInherit Class GameTest
     Protected Shared Sub Play(ByVal tile As Button, ByVal act As Action(Of JeopardyQuest))
         Answer(act)
         tile.PerformClick()
-        Pump()
+    End Sub
+
+    ''' <summary>Plays a tile that team answers right.</summary>
+    Protected Shared Sub Score(ByVal tile As Button, ByVal team As Integer)
+        Play(tile, Sub(q)
+                       For Each name As String In {"cmdTeam0", "cmdCorrect0"}
+                           CType(q.Controls.Find(name & team, True)(0), Button).PerformClick()
+                       Next
+                       q.cmdReturn.PerformClick()
+                   End Sub)
     End Sub
 
     Protected Shared Function Tiles(ByVal board As Jeopardy) As Button()
@@ -130,11 +139,7 @@ Public Class GameTests
         AddSubject("Planets")
         Execute("UPDATE tblCatagories SET chkDouble = 1 WHERE txtCatID LIKE '%Cat03' AND bytSubSort = 2")
         Dim board As Jeopardy = StartGame("Reds", "Blues")
-        Play(board.cmdCat1Val1, Sub(q)
-                                    q.cmdTeam02.PerformClick()
-                                    q.cmdCorrect02.PerformClick()
-                                    q.cmdReturn.PerformClick()
-                                End Sub)
+        Score(board.cmdCat1Val1, 2)
 
         board.cmdCat3Val2.PerformClick()
         Dim wager As JeopardyDouble = OpenForm(Of JeopardyDouble)()
