@@ -4,7 +4,7 @@
 Public Class FinalTests
     Inherits GameTest
 
-    ''' <summary>Plays every tile still open but leave with no team buzzing in; the last one may open the final.</summary>
+    ''' <summary>Plays every open tile but leave with no team buzzing in; the last one may open the final.</summary>
     Private Shared Sub PlayOut(ByVal board As Jeopardy, Optional ByVal leave As Button = Nothing)
         For Each tile As Button In Tiles(board).Where(Function(t) t.Enabled AndAlso t IsNot leave).ToArray()
             Play(tile, Sub(q)

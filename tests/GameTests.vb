@@ -47,7 +47,7 @@ Public MustInherit Class GameTest
         timer.Start()
     End Sub
 
-    ''' <summary>Clicks the button of a message box with the given text.</summary>
+    ''' <summary>Clicks the button with the given text on the next message box (Mono's MessageBoxForm).</summary>
     Protected Shared Sub AnswerMessage(ByVal button As String)
         Answer(Of Form)(Sub(box) box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick(), "MessageBoxForm")
     End Sub
