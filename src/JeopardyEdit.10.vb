@@ -339,6 +339,7 @@ ErrHnd:
 
             End With
             rstData.Close()
+            cboSubjGroup.Items.Remove(strSubjGroup)
         End If
 
 ExitHere:
@@ -407,7 +408,7 @@ ErrHnd:
                         ' The box is picked by having selected text, not by focus.
                         If DirectCast(i, TextBox).SelectedText <> "" Then
                             Clipboard.SetDataObject(DirectCast(i, TextBox).SelectedText)
-                            Exit For
+                            Exit Sub
                         End If
                     End If
                 Next
@@ -433,7 +434,7 @@ ErrHnd:
                                 ' Assigning Nothing to SelectedText removes the selection once it
                                 ' is on the clipboard.
                                 .SelectedText = Nothing
-                                Exit For
+                                Exit Sub
                             End If
                         End With
                     End If
@@ -563,10 +564,7 @@ ErrHnd:
             Check_TwoPart(rstSubject.Fields("chkTwoPart").Value)
             chkTwoPart.Checked = rstSubject.Fields("chkTwoPart").Value
 
-            ' rstData must be open here. Closing a recordset that is already closed raises an
-            ' error, and the handler then ends before Load_JeopardyEdit runs.
-            rstData.Close()
-
+            ' Load_JeopardyEdit opens a new rstData; after a delete the old one is already closed.
             'purpose: populate each note
             Dim bolDone As Boolean = Load_JeopardyEdit()
 

@@ -21,9 +21,8 @@ Partial Public Class JeopardyEdit
         txtSubjGroup.Visible = True
         txtSubjGroup.Focus()
 
-        ' Any error from here on jumps to L1 and ends the sub, so a failed Close leaves the new
-        ' recordset unopened and the subject ID and group not cleared.
-        rstData.Close()
+        ' Any error from here on jumps to L1 and ends the sub, leaving the subject ID and group
+        ' not cleared. After a delete the old rstData is already closed.
         rstData = New ADODB.Recordset
         rstData.CursorLocation = ADODB.CursorLocationEnum.adUseClient
         Select Case lngSubjectID
@@ -252,6 +251,9 @@ L1:
             If bolSaved Then
                 cboSubjGroup.Visible = True
                 cboSubjGroup.Text = strSubjGroup
+                cboSubjGroup.Items.Add(strSubjGroup)
+                clsTeam.SubjectIdent = lngSubjectID
+                clsTeam.SubjectTitle = strSubjGroup
                 txtSubjGroup.Visible = False
             End If
         Else

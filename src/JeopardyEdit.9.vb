@@ -1467,6 +1467,7 @@ Partial Public Class JeopardyEdit
 						Case "7"
 							'Common Categories
 							'-------------------------------------------------------
+							txtTitleCat07.Text = .Fields("txtCatagory").Value
 							If Not IsDbNull(.Fields("memQuestion").Value) Then
 								txtQ01Cat07.Text = .Fields("memQuestion").Value
 							End If
@@ -1524,8 +1525,8 @@ Partial Public Class JeopardyEdit
 			
 		End With
 		
-		' Set only after all rows are loaded and before chkTwoPart changes below. This function
-		' never sets it back to False.
+		' Set only after all rows are loaded and before chkTwoPart changes below, and cleared
+		' after it, when no change event consumed it.
 		bolChkDisable = True
 		
 		' rstSubject must be open and on the current subject's record. If it is closed or at EOF,
@@ -1536,6 +1537,7 @@ Partial Public Class JeopardyEdit
 		Else
 			chkTwoPart.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
+		bolChkDisable = False
 		
 		' False means success to the caller.
 		Load_JeopardyEdit = False

@@ -15,7 +15,6 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
         ' False with no message. Rows already passed to Update are not undone. A row that was
         ' started with AddNew or edited but not yet updated is left pending on the recordset.
         On Error GoTo L2
-        Dim lngTempSubj As Long
         Dim ii As Integer
 
         ' The title comes from the text box for a new subject and from the combo box for an
@@ -51,13 +50,8 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                     ' only read its id and name below.
                     If Not bolSaved Then
                         If bolNewRec Then
-                            .MoveLast()
-                            ' The new id is the stored row count plus one. For example, 4 subjects
-                            ' already stored gives id 5. This yields an unused id only while
-                            ' stored ids run from 1 to N without gaps.
-                            lngTempSubj = .RecordCount + 1
+                            ' The new id is the autonumber, read back below after Update.
                             .AddNew()
-                            .Fields("lngAutoId").Value = lngTempSubj
                             .Fields("txtSubjectName").Value = txtSubjGroup.Text
                         Else
                             ' This renames whatever record rstSubject currently points at. The
@@ -65,7 +59,6 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                             .Fields("txtSubjectName").Value = cboSubjGroup.Text
                         End If
 
-                        lngTempSubj = .Fields("lngAutoId").Value
                         .Fields("chkTwoPart").Value = chkTwoPart.Checked
                         .Update()
                         ' From here on this subject is treated as existing. Later calls skip the

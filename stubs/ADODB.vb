@@ -122,7 +122,8 @@ Namespace Global.ADODB
         End Sub
 
         Private Sub MoveTo(ByVal pos As Integer, Optional ByVal mayLeave As Boolean = False)
-            If m_Rows.Count = 0 Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            ' MoveNext after the last row was deleted reaches EOF.
+            If m_Rows.Count = 0 AndAlso Not mayLeave Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
             If m_Changed.Count > 0 Then Update()
             m_Pos = If(mayLeave, pos, Math.Max(0, pos))
         End Sub

@@ -1,0 +1,175 @@
+''' <summary>
+''' The question editor, opened from the main menu: first subject, new subject, edit and save,
+''' two-part subjects, delete, and the Edit menu.
+''' </summary>
+Public Class EditorTests
+    Inherits RunFolderTest
+
+    Friend Shared Function OpenEditor() As JeopardyEdit
+        Dim menu As New JeopardyMain
+        menu.Show()
+        menu.cmdEdit.PerformClick()
+        Return OpenForm(Of JeopardyEdit)()
+    End Function
+
+    Private Shared Function Box(ByVal ed As JeopardyEdit, ByVal name As String) As Control
+        Return ed.Controls.Find(name, True).Single()
+    End Function
+
+    ''' <summary>Types a title, then moves on to a question as a user does, which saves the subject.</summary>
+    Private Shared Sub TypeTitle(ByVal ed As JeopardyEdit, ByVal title As String)
+        ed.txtSubjGroup.Focus()
+        ed.txtSubjGroup.Text = title
+        ed.txtQ01Cat01.Focus()
+        Pump()
+    End Sub
+
+    ''' <summary>Category c's title is tag &amp; c, question s of it tag &amp; c &amp; s.</summary>
+    Private Shared Sub FillBoard(ByVal ed As JeopardyEdit, ByVal tag As String)
+        For c As Integer = 1 To 7
+            Box(ed, "txtTitleCat0" & c).Text = tag & c
+            For s As Integer = 1 To If(c = 7, 1, 5)
+                Box(ed, "txtQ0" & s & "Cat0" & c).Text = tag & c & s
+                Box(ed, "txtA0" & s & "Cat0" & c).Text = "A" & tag & c & s
+            Next
+        Next
+    End Sub
+
+    Private Shared Function BoardText(ByVal ed As JeopardyEdit) As String
+        Dim texts As New List(Of String)
+        For c As Integer = 1 To 7
+            texts.Add(Box(ed, "txtTitleCat0" & c).Text)
+            For s As Integer = 1 To If(c = 7, 1, 5)
+                texts.Add(Box(ed, "txtQ0" & s & "Cat0" & c).Text & "/" & Box(ed, "txtA0" & s & "Cat0" & c).Text)
+            Next
+        Next
+        Return String.Join(" ", texts)
+    End Function
+
+    Private Sub Choose(ByVal ed As JeopardyEdit, ByVal title As String)
+        ed.cboSubjGroup.SelectedItem = title
+        Pump()
+    End Sub
+
+    <Fact>
+    Public Sub FirstSubjectOnAnEmptyDatabaseIsSavedWhole()
+        Dim ed As JeopardyEdit = OpenEditor()
+        TypeTitle(ed, "Planets")
+        FillBoard(ed, "P")
+        ed.mnuSave.PerformClick()
+        Dim saved As String = BoardText(ed)
+        ed.Close()
+
+        Dim id As Long = CLng(Execute("SELECT lngAutoID FROM tblSubjectName WHERE txtSubjectName = 'Planets'").Rows(0)(0))
+        Assert.Equal(31L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories WHERE lngFamKey = @p0 AND txtTwoPartId = 'a'", id).Rows(0)(0)))
+        ed = OpenEditor()
+        Assert.Equal("Planets", ed.cboSubjGroup.Text)
+        Assert.Equal(saved, BoardText(ed))
+    End Sub
+
+    <Fact>
+    Public Sub NewSubjectAfterSwitchingSubjectsGetsAnIdOfItsOwn()
+        AddSubject("Planets")
+        AddSubject("Rivers")
+        Dim ed As JeopardyEdit = OpenEditor()
+        Choose(ed, "Rivers")
+        ed.mnuNew.PerformClick()
+        TypeTitle(ed, "Oceans")
+        FillBoard(ed, "O")
+        ed.mnuSave.PerformClick()
+
+        Dim id As Long = CLng(Execute("SELECT lngAutoID FROM tblSubjectName WHERE txtSubjectName = 'Oceans'").Rows(0)(0))
+        Assert.Equal(3L, id)
+        Assert.Equal("O11", Execute("SELECT memQuestion FROM tblCatagories WHERE lngFamKey = 3 AND lngAutoID = 1").Rows(0)(0))
+        Assert.Contains("Oceans", Texts(ed.cboSubjGroup.Items))
+        Assert.Equal({"Oceans", "3"}, Texts({clsTeam.SubjectTitle, clsTeam.SubjectIdent}))
+        Choose(ed, "Planets")
+        Choose(ed, "Oceans")
+        Assert.Equal("O11", ed.txtQ01Cat01.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EditedBoardIsSavedAndReopenedWithItsFinalTitleAndDailyDoubles()
+        AddSubject("Planets")
+        Dim ed As JeopardyEdit = OpenEditor()
+        Assert.Equal("Cat 7a", ed.txtTitleCat07.Text)
+        ed.txtQ01Cat01.Text = "Red planet?"
+        ed.dec02Cat01.Text = "250"
+        ed.chkC1Dbl3.Checked = True
+        ed.mnuSave.PerformClick()
+        ed.Close()
+
+        Dim rows As DataRowCollection = Execute("SELECT memQuestion, curQuestValue, chkDouble, txtCatagory FROM tblCatagories WHERE lngAutoID IN (1, 2, 3, 31) ORDER BY lngAutoID").Rows
+        Assert.Equal({"Red planet?", "250", "True", "Cat 7a"}, Texts({rows(0)!memQuestion, rows(1)!curQuestValue, rows(2)!chkDouble, rows(3)!txtCatagory}))
+        ed = OpenEditor()
+        Assert.Equal({"Red planet?", "250", "True", "False", "Cat 7a"},
+                     Texts({ed.txtQ01Cat01.Text, ed.dec02Cat01.Text, ed.chkC1Dbl3.Checked, ed.chkC1Dbl1.Checked, ed.txtTitleCat07.Text}))
+    End Sub
+
+    <Fact>
+    Public Sub TwoPartSubjectKeepsBothParts()
+        AddSubject("Planets")
+        Dim ed As JeopardyEdit = OpenEditor()
+        ed.chkTwoPart.Checked = True
+        Assert.True(ed.cmdViewPart.Visible)
+        ed.cmdViewPart.PerformClick()
+        Assert.Equal("Part Two", ed.lblPartIdent.Text)
+        Assert.Equal("1000", ed.dec01Cat01.Text)
+        FillBoard(ed, "B")
+        ed.cmdViewPart.PerformClick()
+        Assert.Equal("Q 1.1a", ed.txtQ01Cat01.Text)
+        ed.Close()
+
+        Assert.Equal(True, Execute("SELECT chkTwoPart FROM tblSubjectName").Rows(0)(0))
+        Assert.Equal(31L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories WHERE txtTwoPartId = 'b'").Rows(0)(0)))
+        ed = OpenEditor()
+        Assert.Equal("Q 1.1a", ed.txtQ01Cat01.Text)
+        ed.cmdViewPart.PerformClick()
+        Assert.Equal({"B11", "AB65", "1000"}, Texts({ed.txtQ01Cat01.Text, ed.txtA05Cat06.Text, ed.dec01Cat01.Text}))
+    End Sub
+
+    <Fact>
+    Public Sub DeletedSubjectLeavesTheListAndAnotherOpens()
+        AddSubject("Planets", True)
+        AddSubject("Rivers")
+        Execute("UPDATE tblCatagories SET memQuestion = 'Nile?' WHERE lngFamKey = 2 AND lngAutoID = 1")
+        Dim ed As JeopardyEdit = OpenEditor()
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Delete Planets")
+                                    If box Is Nothing Then Return
+                                    answer.Stop()
+                                    box.Controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Yes")).PerformClick()
+                                End Sub
+        answer.Start()
+        ed.mnuDeleteRec.PerformClick()
+
+        Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblSubjectName WHERE lngAutoID = 1").Rows(0)(0)))
+        Assert.Equal({"Rivers"}, Texts(ed.cboSubjGroup.Items))
+        Choose(ed, "Rivers")
+        Assert.Equal("Nile?", ed.txtQ01Cat01.Text)
+        ed.Close()
+        Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories WHERE lngFamKey = 1").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuCutsCopiesPastesAndUndoes()
+        AddSubject("Planets")
+        Dim ed As JeopardyEdit = OpenEditor()
+        ed.txtQ01Cat01.Text = "Mars Venus"
+        ed.txtQ01Cat01.Select(0, 4)
+        ed.txtQ01Cat02.Text = "Pluto"
+        ed.txtQ01Cat02.Select(0, 5)
+        ed.mnuCopy.PerformClick()
+        Assert.Equal("Mars", Clipboard.GetText())
+        ed.mnuCut.PerformClick()
+        Assert.Equal({" Venus", "Pluto"}, Texts({ed.txtQ01Cat01.Text, ed.txtQ01Cat02.Text}))
+
+        ed.txtA01Cat01.Focus()
+        ed.txtA01Cat01.Select(ed.txtA01Cat01.TextLength, 0)
+        ed.mnuPaste.PerformClick()
+        Assert.Equal("A 1.1aMars", ed.txtA01Cat01.Text)
+        ed.mnuUndo.PerformClick()
+        Assert.Equal("A 1.1a", ed.txtA01Cat01.Text)
+    End Sub
+End Class
