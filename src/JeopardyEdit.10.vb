@@ -145,12 +145,11 @@ Partial Public Class JeopardyEdit
         ' Set up to find PictureBox form.
         ' Contructed as oleX[#]Cat[X]
         If bolQuest Then
-            ' The name assumes "C" sits at index 1, so indexes 2 and 4 are the same digits read
-            ' above. For sort 3 in category 1 this builds oleQ03Cat01 or oleA03Cat01. Only
-            ' single-digit values fit this pattern.
-            strCatPic = "oleQ0" & strOlePic.Substring(4, 1) & "Cat0" & strOlePic.Substring(2, 1)
+            ' The digits one and three past "C" are the ones read above. For sort 3 in category 1
+            ' this builds oleQ03Cat01 or oleA03Cat01.
+            strCatPic = "oleQ0" & strOlePic.Substring(strOlePic.IndexOf("C") + 3, 1) & "Cat0" & strOlePic.Substring(strOlePic.IndexOf("C") + 1, 1)
         Else
-            strCatPic = "oleA0" & strOlePic.Substring(4, 1) & "Cat0" & strOlePic.Substring(2, 1)
+            strCatPic = "oleA0" & strOlePic.Substring(strOlePic.IndexOf("C") + 3, 1) & "Cat0" & strOlePic.Substring(strOlePic.IndexOf("C") + 1, 1)
         End If
 
         Dim bolDone As Boolean = False

@@ -23,7 +23,8 @@ Partial Class ViewPicture
         Me.olePicture.Location = New System.Drawing.Point(0, 0)
         Me.olePicture.Name = "olePicture"
         Me.olePicture.Size = New System.Drawing.Size(448, 416)
-        Me.olePicture.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        ' Normal, not AutoSize: Mono does not paint a picture box that AutoSize has resized.
+        Me.olePicture.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Normal
         Me.olePicture.TabIndex = 0
         Me.olePicture.TabStop = False
         '

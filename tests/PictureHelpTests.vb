@@ -1,0 +1,98 @@
+''' <summary>
+''' The editor's pictures (attached, viewed, shown in the game) and its Help menu.
+''' </summary>
+Public Class PictureHelpTests
+    Inherits RunFolderTest
+
+    ''' <summary>
+    ''' Answers the picture button's file dialog as a user does: Personal first (Mono's dialog
+    ''' refuses to open anything while it stands in a folder that is gone), then the file's name.
+    ''' </summary>
+    Private Shared Sub ChooseFileWhenAsked(ByVal path As String)
+        Dim answer As New Timer With {.Interval = 100}
+        Dim atHome As Boolean
+        AddHandler answer.Tick, Sub()
+                                    Dim dlg As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Find Picture to Insert")
+                                    If dlg Is Nothing Then Return
+                                    If Not atHome Then
+                                        atHome = True
+                                        Dim personal As Control = dlg.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).First(Function(c) c.Text = "Personal")
+                                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(personal, {EventArgs.Empty})
+                                        Return
+                                    End If
+                                    answer.Stop()
+                                    Dim label As Label = dlg.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
+                                    dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.Top = label.Top).Text = path
+                                    dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                End Sub
+        answer.Start()
+    End Sub
+
+    Private Shared Function MakePicture(ByVal path As String) As String
+        Using bmp As New Drawing.Bitmap(37, 23)
+            bmp.Save(path, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub AttachedPictureIsCopiedNamedAndViewed()
+        ' A two-digit subject id, as the picture's name then has two characters before "C".
+        Execute("INSERT INTO sqlite_sequence VALUES ('tblSubjectName', 11)")
+        AddSubject("Planets")
+        Dim ed As JeopardyEdit = EditorTests.OpenEditor()
+        ChooseFileWhenAsked(MakePicture(IO.Path.Combine(Folder, "globe.jpg")))
+        ed.cmdPicQ1C1.PerformClick()
+
+        Assert.Equal("12C1Q1a.jpg", Execute("SELECT txtQuestOle FROM tblCatagories WHERE lngAutoID = 1").Rows(0)(0))
+        Assert.True(IO.File.Exists(IO.Path.Combine(Folder, "Pictures", "12C1Q1a.jpg")))
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed.Controls.Find("oleQ01Cat01", True)(0), {EventArgs.Empty})
+        Dim viewer As ViewPicture = OpenForm(Of ViewPicture)()
+        Assert.Equal("Catagory 01 Question 01", viewer.Text)
+        Assert.Equal(New Drawing.Size(37, 23), viewer.olePicture.Image.Size)
+    End Sub
+
+    <Fact>
+    Public Sub QuestionsPictureShowsWhenItIsPlayed()
+        AddSubject("Planets")
+        MakePicture(IO.Path.Combine(Folder, "Pictures", "1C1Q1a.jpg"))
+        Execute("UPDATE tblCatagories SET txtQuestOle = '1C1Q1a.jpg' WHERE lngAutoID = 1")
+        Dim menu As New JeopardyMain
+        menu.Show()
+        menu.cmdPlay.PerformClick()
+        Dim options As JeopardyOptions = OpenForm(Of JeopardyOptions)()
+        options.txtTeam01.Text = "Owls"
+        options.txtTeam02.Text = "Larks"
+        options.cmdContinue.PerformClick()
+        Dim shown As Drawing.Size
+        Dim look As New Timer With {.Interval = 100}
+        AddHandler look.Tick, Sub()
+                                  Dim quest As JeopardyQuest = Application.OpenForms.OfType(Of JeopardyQuest)().FirstOrDefault()
+                                  If quest Is Nothing Then Return
+                                  look.Stop()
+                                  If quest.oleQuest.Image IsNot Nothing Then shown = quest.oleQuest.Image.Size
+                                  quest.Close()
+                              End Sub
+        look.Start()
+        OpenForm(Of Jeopardy)().cmdCat1Val1.PerformClick()
+        Assert.Equal(New Drawing.Size(37, 23), shown)
+    End Sub
+
+    <Fact>
+    Public Sub HelpMenuShowsEachTopicAndAbout()
+        AddSubject("Planets")
+        Dim ed As JeopardyEdit = EditorTests.OpenEditor()
+        ed.mnuInstructions.PerformClick()
+        Dim help As TreeHelp = OpenForm(Of TreeHelp)()
+        Dim topics As New List(Of String)
+        For Each node As TreeNode In help.ctlTreeView.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)())
+            help.ctlTreeView.SelectedNode = node
+            topics.Add(help.ctlRichText.Text)
+        Next
+        Assert.Equal(11, topics.Where(Function(t) t <> "").Distinct().Count())
+        Assert.Contains("Pictures folder", topics(2))
+
+        ed.mnuAbout.PerformClick()
+        Assert.NotNull(OpenForm(Of AboutJeopardy)())
+    End Sub
+End Class
