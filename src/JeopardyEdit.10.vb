@@ -145,12 +145,11 @@ Partial Public Class JeopardyEdit
         ' Set up to find PictureBox form.
         ' Contructed as oleX[#]Cat[X]
         If bolQuest Then
-            ' The name assumes "C" sits at index 1, so indexes 2 and 4 are the same digits read
-            ' above. For sort 3 in category 1 this builds oleQ03Cat01 or oleA03Cat01. Only
-            ' single-digit values fit this pattern.
-            strCatPic = "oleQ0" & strOlePic.Substring(4, 1) & "Cat0" & strOlePic.Substring(2, 1)
+            ' The digits one and three past "C" are the ones read above. For sort 3 in category 1
+            ' this builds oleQ03Cat01 or oleA03Cat01.
+            strCatPic = "oleQ0" & strOlePic.Substring(strOlePic.IndexOf("C") + 3, 1) & "Cat0" & strOlePic.Substring(strOlePic.IndexOf("C") + 1, 1)
         Else
-            strCatPic = "oleA0" & strOlePic.Substring(4, 1) & "Cat0" & strOlePic.Substring(2, 1)
+            strCatPic = "oleA0" & strOlePic.Substring(strOlePic.IndexOf("C") + 3, 1) & "Cat0" & strOlePic.Substring(strOlePic.IndexOf("C") + 1, 1)
         End If
 
         Dim bolDone As Boolean = False
@@ -339,6 +338,7 @@ ErrHnd:
 
             End With
             rstData.Close()
+            cboSubjGroup.Items.Remove(strSubjGroup)
         End If
 
 ExitHere:
@@ -407,7 +407,7 @@ ErrHnd:
                         ' The box is picked by having selected text, not by focus.
                         If DirectCast(i, TextBox).SelectedText <> "" Then
                             Clipboard.SetDataObject(DirectCast(i, TextBox).SelectedText)
-                            Exit For
+                            Exit Sub
                         End If
                     End If
                 Next
@@ -433,7 +433,7 @@ ErrHnd:
                                 ' Assigning Nothing to SelectedText removes the selection once it
                                 ' is on the clipboard.
                                 .SelectedText = Nothing
-                                Exit For
+                                Exit Sub
                             End If
                         End With
                     End If
@@ -563,10 +563,7 @@ ErrHnd:
             Check_TwoPart(rstSubject.Fields("chkTwoPart").Value)
             chkTwoPart.Checked = rstSubject.Fields("chkTwoPart").Value
 
-            ' rstData must be open here. Closing a recordset that is already closed raises an
-            ' error, and the handler then ends before Load_JeopardyEdit runs.
-            rstData.Close()
-
+            ' Load_JeopardyEdit opens a new rstData; after a delete the old one is already closed.
             'purpose: populate each note
             Dim bolDone As Boolean = Load_JeopardyEdit()
 
