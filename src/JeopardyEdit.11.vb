@@ -264,11 +264,9 @@ L1:
                     ' loss.
                     bolToggle = True
                 Else
-                    ' Declining closes this form and opens a new main form; JeopardyEdit_Closed
-                    ' then saves and opens a second one.
+                    ' Declining closes this form; JeopardyEdit_Closed then saves and opens the
+                    ' main form.
                     Me.Close()
-                    Dim JeopardyMain As New JeopardyMain
-                    JeopardyMain.Show()
                 End If
             End If
         End If

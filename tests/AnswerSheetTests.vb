@@ -6,10 +6,7 @@ Public Class AnswerSheetTests
     Inherits RunFolderTest
 
     Private Function OpenPrintScreen() As JeopardyPrint
-        Dim menu As New JeopardyMain
-        menu.Show()
-        menu.cmdPrint.PerformClick()
-        Return OpenForm(Of JeopardyPrint)()
+        Return FromMenu(Of JeopardyPrint)(Function(m) m.cmdPrint)
     End Function
 
     Private Shared Function Count(Of T As Form)() As Integer

@@ -6,10 +6,7 @@ Public Class EditorTests
     Inherits RunFolderTest
 
     Friend Shared Function OpenEditor() As JeopardyEdit
-        Dim menu As New JeopardyMain
-        menu.Show()
-        menu.cmdEdit.PerformClick()
-        Return OpenForm(Of JeopardyEdit)()
+        Return FromMenu(Of JeopardyEdit)(Function(m) m.cmdEdit)
     End Function
 
     Private Shared Function Box(ByVal ed As JeopardyEdit, ByVal name As String) As Control
@@ -134,14 +131,7 @@ Public Class EditorTests
         AddSubject("Rivers")
         Execute("UPDATE tblCatagories SET memQuestion = 'Nile?' WHERE lngFamKey = 2 AND lngAutoID = 1")
         Dim ed As JeopardyEdit = OpenEditor()
-        Dim answer As New Timer With {.Interval = 100}
-        AddHandler answer.Tick, Sub()
-                                    Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Delete Planets")
-                                    If box Is Nothing Then Return
-                                    answer.Stop()
-                                    box.Controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Yes")).PerformClick()
-                                End Sub
-        answer.Start()
+        AnswerMessage("Yes")
         ed.mnuDeleteRec.PerformClick()
 
         Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblSubjectName WHERE lngAutoID = 1").Rows(0)(0)))
@@ -150,6 +140,15 @@ Public Class EditorTests
         Assert.Equal("Nile?", ed.txtQ01Cat01.Text)
         ed.Close()
         Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories WHERE lngFamKey = 1").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub DecliningTheTitlePromptGoesBackToOneMainMenu()
+        Dim ed As JeopardyEdit = OpenEditor()
+        AnswerMessage("No")
+        TypeTitle(ed, "")
+        Assert.True(ed.IsDisposed)
+        Assert.Single(Application.OpenForms.OfType(Of JeopardyMain)())
     End Sub
 
     <Fact>

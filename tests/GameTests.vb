@@ -6,10 +6,7 @@ Public MustInherit Class GameTest
 
     ''' <summary>Main menu, Play a Game: the setup form.</summary>
     Protected Shared Function PlayAGame() As JeopardyOptions
-        Dim menu As New JeopardyMain
-        menu.Show()
-        menu.cmdPlay.PerformClick()
-        Return OpenForm(Of JeopardyOptions)()
+        Return FromMenu(Of JeopardyOptions)(Function(m) m.cmdPlay)
     End Function
 
     ''' <summary>Main menu, Play a Game, then SetUp.</summary>
@@ -30,27 +27,6 @@ Public MustInherit Class GameTest
         options.cmdContinue.PerformClick()
         Return OpenForm(Of Jeopardy)()
     End Function
-
-    ''' <summary>
-    ''' Answers the next form of type T to show (a modal dialog) from a timer; closes it if the
-    ''' answer left it open, so that a broken dialog fails the test instead of hanging it.
-    ''' </summary>
-    Protected Shared Sub Answer(Of T As Form)(ByVal act As Action(Of T), Optional ByVal typeName As String = Nothing)
-        Dim timer As New Timer With {.Interval = 10}
-        AddHandler timer.Tick, Sub()
-                                   Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = If(typeName, f.GetType().Name))
-                                   If frm Is Nothing Then Return
-                                   timer.Stop()
-                                   act(frm)
-                                   If frm.Visible Then frm.Close()
-                               End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>Clicks the button with the given text on the next message box (Mono's MessageBoxForm).</summary>
-    Protected Shared Sub AnswerMessage(ByVal button As String)
-        Answer(Of Form)(Sub(box) box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick(), "MessageBoxForm")
-    End Sub
 
     ''' <summary>Plays a tile: act answers its question dialog.</summary>
     Protected Shared Sub Play(ByVal tile As Button, ByVal act As Action(Of JeopardyQuest))

@@ -14,10 +14,7 @@ Public Class HistoryTests
             clsTeam.TeamWinners(team) = If(team = 2, 600, 0)
         Next
         modSaveData.Save_Data()
-        Dim menu As New JeopardyMain
-        menu.Show()
-        menu.cmdHistory.PerformClick()
-        Return OpenForm(Of HistDataGrid)()
+        Return FromMenu(Of HistDataGrid)(Function(m) m.cmdHistory)
     End Function
 
     ' A failed save shows an error box; closing it lets the test fail instead of waiting for ever.

@@ -6,12 +6,9 @@ Public Class MainMenuTests
     Inherits RunFolderTest
 
     Private Function OpenFromMenu(Of T As Form)(ByVal button As Func(Of JeopardyMain, Button)) As T
-        Dim menu As New JeopardyMain
-        menu.Show()
-        button(menu).PerformClick()
-        Dim frm As T = OpenForm(Of T)()
+        Dim frm As T = FromMenu(Of T)(button)
         Assert.NotNull(frm)
-        Assert.False(menu.Visible)
+        Assert.Null(OpenForm(Of JeopardyMain)())
         Return frm
     End Function
 

@@ -57,10 +57,7 @@ Public Class PictureHelpTests
         AddSubject("Planets")
         MakePicture(IO.Path.Combine(Folder, "Pictures", "1C1Q1a.jpg"))
         Execute("UPDATE tblCatagories SET txtQuestOle = '1C1Q1a.jpg' WHERE lngAutoID = 1")
-        Dim menu As New JeopardyMain
-        menu.Show()
-        menu.cmdPlay.PerformClick()
-        Dim options As JeopardyOptions = OpenForm(Of JeopardyOptions)()
+        Dim options As JeopardyOptions = FromMenu(Of JeopardyOptions)(Function(m) m.cmdPlay)
         options.txtTeam01.Text = "Owls"
         options.txtTeam02.Text = "Larks"
         options.cmdContinue.PerformClick()

@@ -20,11 +20,9 @@ Public MustInherit Class RunFolderTest
         For Each name As String In {"Left.ico", "Right.ico"}
             IO.File.Copy(IO.Path.Combine(binFolder, name), IO.Path.Combine(Folder, name))
         Next
-        If IO.Directory.Exists(IO.Path.Combine(binFolder, "Tutorial")) Then
-            For Each file As String In IO.Directory.GetFiles(IO.Path.Combine(binFolder, "Tutorial"))
-                IO.File.Copy(file, IO.Path.Combine(Folder, "Tutorial", IO.Path.GetFileName(file)))
-            Next
-        End If
+        For Each file As String In IO.Directory.GetFiles(IO.Path.Combine(binFolder, "Tutorial"))
+            IO.File.Copy(file, IO.Path.Combine(Folder, "Tutorial", IO.Path.GetFileName(file)))
+        Next
         Execute(IO.File.ReadAllText(IO.Path.Combine(binFolder, "Data.sql")))
         m_OldDirectory = Environment.CurrentDirectory
         Environment.CurrentDirectory = Folder
@@ -74,6 +72,35 @@ Public MustInherit Class RunFolderTest
         For i As Integer = 1 To 5
             Application.DoEvents()
         Next
+    End Sub
+
+    ''' <summary>Starts on the main menu, clicks one of its buttons and returns the form it opened.</summary>
+    Protected Shared Function FromMenu(Of T As Form)(ByVal button As Func(Of JeopardyMain, Button)) As T
+        Dim menu As New JeopardyMain
+        menu.Show()
+        button(menu).PerformClick()
+        Return OpenForm(Of T)()
+    End Function
+
+    ''' <summary>
+    ''' Answers the next form of type T to show (a modal dialog) from a timer; closes it if the
+    ''' answer left it open, so that a broken dialog fails the test instead of hanging it.
+    ''' </summary>
+    Protected Shared Sub Answer(Of T As Form)(ByVal act As Action(Of T), Optional ByVal typeName As String = Nothing)
+        Dim timer As New Timer With {.Interval = 10}
+        AddHandler timer.Tick, Sub()
+                                   Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = If(typeName, f.GetType().Name))
+                                   If frm Is Nothing Then Return
+                                   timer.Stop()
+                                   act(frm)
+                                   If frm.Visible Then frm.Close()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Clicks the button with the given text on the next message box (Mono's MessageBoxForm).</summary>
+    Protected Shared Sub AnswerMessage(ByVal button As String)
+        Answer(Of Form)(Sub(box) box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick(), "MessageBoxForm")
     End Sub
 
     Protected Shared Function OpenForm(Of T As Form)() As T
