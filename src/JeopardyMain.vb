@@ -322,22 +322,22 @@ Err_Handler:
 
             intWinners(intCount) = clsTeam.TeamWinners(intCount)
 
-            If intWinners(intCount) > 0 Then
-                Select Case intCount
-                    Case 1
-                        Me.lblTeam01.BackColor = Color.Yellow
-                        Me.lblTeam01.ForeColor = Color.Black
-                    Case 2
-                        Me.lblTeam02.BackColor = Color.Yellow
-                        Me.lblTeam02.ForeColor = Color.Black
-                    Case 3
-                        Me.lblTeam03.BackColor = Color.Yellow
-                        Me.lblTeam03.ForeColor = Color.Black
-                    Case 4
-                        Me.lblTeam04.BackColor = Color.Yellow
-                        Me.lblTeam04.ForeColor = Color.Black
-                End Select
-            End If
+            If intWinners(intCount) <= 0 Then Continue For
+
+            Select Case intCount
+                Case 1
+                    Me.lblTeam01.BackColor = Color.Yellow
+                    Me.lblTeam01.ForeColor = Color.Black
+                Case 2
+                    Me.lblTeam02.BackColor = Color.Yellow
+                    Me.lblTeam02.ForeColor = Color.Black
+                Case 3
+                    Me.lblTeam03.BackColor = Color.Yellow
+                    Me.lblTeam03.ForeColor = Color.Black
+                Case 4
+                    Me.lblTeam04.BackColor = Color.Yellow
+                    Me.lblTeam04.ForeColor = Color.Black
+            End Select
         Next
 
     End Sub

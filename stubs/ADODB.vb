@@ -45,11 +45,12 @@ Namespace Global.ADODB
     End Class
 
     Public Class Recordset
+        Private Const NoCurrentRow As String = "Either BOF or EOF is True, or the current record has been deleted."
         Private m_Conn As Connection
         Private m_Table As String
         Private m_Names As List(Of String)
+        ' Each row holds its rowid first, then the values of the selected columns.
         Private m_Rows As List(Of Object())
-        Private m_RowIds As List(Of Long)
         Private m_Pos As Integer
         Private m_Adding As Boolean
         Private m_Changed As New HashSet(Of Integer)
@@ -61,7 +62,6 @@ Namespace Global.ADODB
             Dim sql As String = Regex.Replace(Global.JeopardyTut.JetSql.Translate(Source), "^\s*SELECT\s", "SELECT rowid, ", RegexOptions.IgnoreCase)
             m_Names = New List(Of String)
             m_Rows = New List(Of Object())
-            m_RowIds = New List(Of Long)
             Using cmd As New SqliteCommand(sql, ActiveConnection.Db), reader As SqliteDataReader = cmd.ExecuteReader()
                 For i As Integer = 1 To reader.FieldCount - 1
                     m_Names.Add(reader.GetName(i))
@@ -69,7 +69,6 @@ Namespace Global.ADODB
                 While reader.Read()
                     Dim values(reader.FieldCount - 1) As Object
                     reader.GetValues(values)
-                    m_RowIds.Add(CLng(values(0)))
                     m_Rows.Add(values)
                 End While
             End Using
@@ -112,18 +111,18 @@ Namespace Global.ADODB
         End Sub
 
         Public Sub MoveNext()
-            If EOF Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If EOF Then Throw New InvalidOperationException(NoCurrentRow)
             MoveTo(m_Pos + 1, True)
         End Sub
 
         Public Sub MovePrevious()
-            If m_Pos < 0 Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If m_Pos < 0 Then Throw New InvalidOperationException(NoCurrentRow)
             MoveTo(m_Pos - 1, True)
         End Sub
 
         Private Sub MoveTo(ByVal pos As Integer, Optional ByVal mayLeave As Boolean = False)
             ' MoveNext after the last row was deleted reaches EOF.
-            If m_Rows.Count = 0 AndAlso Not mayLeave Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If m_Rows.Count = 0 AndAlso Not mayLeave Then Throw New InvalidOperationException(NoCurrentRow)
             If m_Changed.Count > 0 Then Update()
             m_Pos = If(mayLeave, pos, Math.Max(0, pos))
         End Sub
@@ -135,7 +134,6 @@ Namespace Global.ADODB
                 values(i) = DBNull.Value
             Next
             m_Rows.Add(values)
-            m_RowIds.Add(0)
             m_Pos = m_Rows.Count - 1
             m_Adding = True
         End Sub
@@ -144,21 +142,19 @@ Namespace Global.ADODB
             Dim row As Object() = CurrentRow()
             Using cmd As New SqliteCommand(m_Conn.Db)
                 Dim columns As New List(Of String)
+                Dim sets As New List(Of String)
                 For Each i As Integer In m_Changed
                     columns.Add(m_Names(i - 1))
+                    sets.Add(m_Names(i - 1) & " = @p" & i)
                     cmd.Parameters.AddWithValue("@p" & i, row(i))
                 Next
                 If m_Adding Then
                     cmd.CommandText = "INSERT INTO " & m_Table & If(columns.Count = 0, " DEFAULT VALUES", " (" & String.Join(", ", columns) & ") VALUES (@p" & String.Join(", @p", m_Changed) & ")") & "; SELECT last_insert_rowid()"
-                    m_RowIds(m_Pos) = CLng(cmd.ExecuteScalar())
+                    row(0) = cmd.ExecuteScalar()
                     m_Adding = False
                     Reload()
                 ElseIf columns.Count > 0 Then
-                    Dim sets As New List(Of String)
-                    For Each i As Integer In m_Changed
-                        sets.Add(m_Names(i - 1) & " = @p" & i)
-                    Next
-                    cmd.CommandText = "UPDATE " & m_Table & " SET " & String.Join(", ", sets) & " WHERE rowid = " & m_RowIds(m_Pos)
+                    cmd.CommandText = "UPDATE " & m_Table & " SET " & String.Join(", ", sets) & " WHERE rowid = " & CLng(row(0))
                     cmd.ExecuteNonQuery()
                 End If
             End Using
@@ -167,21 +163,20 @@ Namespace Global.ADODB
 
         ' Reads the new row back so that its autonumber and the column defaults can be read.
         Private Sub Reload()
-            Using cmd As New SqliteCommand("SELECT rowid, " & String.Join(", ", m_Names) & " FROM " & m_Table & " WHERE rowid = " & m_RowIds(m_Pos), m_Conn.Db), reader As SqliteDataReader = cmd.ExecuteReader()
+            Using cmd As New SqliteCommand("SELECT rowid, " & String.Join(", ", m_Names) & " FROM " & m_Table & " WHERE rowid = " & CLng(m_Rows(m_Pos)(0)), m_Conn.Db), reader As SqliteDataReader = cmd.ExecuteReader()
                 reader.Read()
                 reader.GetValues(m_Rows(m_Pos))
             End Using
         End Sub
 
         Public Sub Delete()
-            CurrentRow()
+            Dim row As Object() = CurrentRow()
             If Not m_Adding Then
-                Using cmd As New SqliteCommand("DELETE FROM " & m_Table & " WHERE rowid = " & m_RowIds(m_Pos), m_Conn.Db)
+                Using cmd As New SqliteCommand("DELETE FROM " & m_Table & " WHERE rowid = " & CLng(row(0)), m_Conn.Db)
                     cmd.ExecuteNonQuery()
                 End Using
             End If
             m_Rows.RemoveAt(m_Pos)
-            m_RowIds.RemoveAt(m_Pos)
             m_Changed.Clear()
             m_Adding = False
             ' The next MoveNext reaches the row that followed the deleted one.
@@ -195,7 +190,7 @@ Namespace Global.ADODB
         End Sub
 
         Private Function CurrentRow() As Object()
-            If m_Pos < 0 OrElse m_Pos >= m_Rows.Count Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If m_Pos < 0 OrElse m_Pos >= m_Rows.Count Then Throw New InvalidOperationException(NoCurrentRow)
             Return m_Rows(m_Pos)
         End Function
 

@@ -84,9 +84,7 @@ Public Class GameTests
         AddSubject("Planets")
         Execute("UPDATE tblCatagories SET txtQuestOle = 'q.png', txtAnsOle = 'a.png' WHERE txtCatID LIKE '%Cat02' AND bytSubSort = 3")
         For Each name As String In {"q.png", "a.png"}
-            Using picture As New Drawing.Bitmap(8, 8)
-                picture.Save(IO.Path.Combine(Folder, "Pictures", name))
-            End Using
+            MakePicture(IO.Path.Combine(Folder, "Pictures", name))
         Next
         Dim board As Jeopardy = StartGame("Reds", "Blues")
         Dim seen() As Object = Nothing

@@ -2,7 +2,7 @@
 ''' The editor's pictures (attached, viewed, shown in the game) and its Help menu.
 ''' </summary>
 Public Class PictureHelpTests
-    Inherits RunFolderTest
+    Inherits GameTest
 
     ''' <summary>
     ''' Answers the picture button's file dialog as a user does: Personal first (Mono's dialog
@@ -28,13 +28,6 @@ Public Class PictureHelpTests
         answer.Start()
     End Sub
 
-    Private Shared Function MakePicture(ByVal path As String) As String
-        Using bmp As New Drawing.Bitmap(37, 23)
-            bmp.Save(path, Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
-        Return path
-    End Function
-
     <Fact>
     Public Sub AttachedPictureIsCopiedNamedAndViewed()
         ' A two-digit subject id, as the picture's name then has two characters before "C".
@@ -57,21 +50,10 @@ Public Class PictureHelpTests
         AddSubject("Planets")
         MakePicture(IO.Path.Combine(Folder, "Pictures", "1C1Q1a.jpg"))
         Execute("UPDATE tblCatagories SET txtQuestOle = '1C1Q1a.jpg' WHERE lngAutoID = 1")
-        Dim options As JeopardyOptions = FromMenu(Of JeopardyOptions)(Function(m) m.cmdPlay)
-        options.txtTeam01.Text = "Owls"
-        options.txtTeam02.Text = "Larks"
-        options.cmdContinue.PerformClick()
         Dim shown As Drawing.Size
-        Dim look As New Timer With {.Interval = 100}
-        AddHandler look.Tick, Sub()
-                                  Dim quest As JeopardyQuest = Application.OpenForms.OfType(Of JeopardyQuest)().FirstOrDefault()
-                                  If quest Is Nothing Then Return
-                                  look.Stop()
-                                  If quest.oleQuest.Image IsNot Nothing Then shown = quest.oleQuest.Image.Size
-                                  quest.Close()
-                              End Sub
-        look.Start()
-        OpenForm(Of Jeopardy)().cmdCat1Val1.PerformClick()
+        Play(StartGame("Owls", "Larks").cmdCat1Val1, Sub(quest)
+                                                         If quest.oleQuest.Image IsNot Nothing Then shown = quest.oleQuest.Image.Size
+                                                     End Sub)
         Assert.Equal(New Drawing.Size(37, 23), shown)
     End Sub
 

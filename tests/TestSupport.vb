@@ -67,6 +67,14 @@ Public MustInherit Class RunFolderTest
         Return items.Cast(Of Object)().Select(Function(item) CStr(item)).ToArray()
     End Function
 
+    ''' <summary>Saves a 37 x 23 picture at path.</summary>
+    Protected Shared Function MakePicture(ByVal path As String) As String
+        Using bmp As New Drawing.Bitmap(37, 23)
+            bmp.Save(path, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return path
+    End Function
+
     ''' <summary>Lets the forms handle their pending events.</summary>
     Protected Shared Sub Pump()
         For i As Integer = 1 To 5
