@@ -343,10 +343,9 @@ Err_Handler:
     End Sub
 
     ''' <summary>
-    ''' Closed fires after the form is gone, so answering No can't keep the game open; it only skips
-    ''' opening JeopardyOptions.
+    ''' Closing fires before the form is gone, so answering No cancels the close and keeps the game.
     ''' </summary>
-    Private Sub Jeopardy_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub Jeopardy_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         'If the game is over then don't bother to ask if the player really wishes to leave.
         '  Otherwise warn them.
         If clsTeam.GameOver = True Then
@@ -357,6 +356,9 @@ Err_Handler:
             If MessageBox.Show("This game will not be saved are you sure that you wish to exit?", "Exit Tutorial", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 Dim frmX As New JeopardyOptions
                 frmX.Show()
+            Else
+                e.Cancel = True
+                Exit Sub
             End If
         End If
 

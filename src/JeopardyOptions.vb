@@ -278,6 +278,9 @@ ErrorHandler:
             GoTo ErrorHandler
         End If
         clsTeam.TeamCount = bytTeamCount
+        ' Slots past the team count hold no name, so an earlier, larger game's names are not saved.
+        clsTeam.TeamMember(3) = Nothing
+        clsTeam.TeamMember(4) = Nothing
         'get team names
         Select Case bytTeamCount
             ' A slot whose text box is hidden is in champion mode, so its name comes from the

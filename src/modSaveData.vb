@@ -43,8 +43,8 @@ Module modSaveData
             .Fields("curTeam02").Value = clsTeam.TeamScore(2)
             .Fields("curTeam03").Value = clsTeam.TeamScore(3)
             .Fields("curTeam04").Value = clsTeam.TeamScore(4)
-            ' All four team slots are written whatever the count, so unused slots store whatever
-            ' clsTeam holds for them.
+            ' All four team slots are written whatever the count; the setup form clears the names
+            ' of the unused ones.
             .Fields("bytTeamCount").Value = clsTeam.TeamCount
             .Fields("txtCatagory").Value = clsTeam.SubjectTitle
             .Update()

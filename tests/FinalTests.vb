@@ -81,6 +81,20 @@ Public Class FinalTests
     End Sub
 
     <Fact>
+    Public Sub ATwoTeamMatchAfterAThreeTeamGameStoresNoThirdName()
+        AddSubject("Planets")
+        AnswerMessage("Yes")
+        StartGame("A", "B", "C").Close()
+        Dim board As Jeopardy = SetUp("D", "E")
+        Answer(Of JeopardyFinal)(Sub(f)
+                                     f.cmdViewQuest.PerformClick()
+                                     f.cmdReturn.PerformClick()
+                                 End Sub)
+        PlayOut(board)
+        Assert.Equal({"D", "E", DBNull.Value}, Execute("SELECT txtTeam01, txtTeam02, txtTeam03 FROM tblMatch").Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub AGameWithoutAFinalShowsItsWinnerOnTheBoard()
         AddSubject("Planets")
         Execute("DELETE FROM tblCatagories WHERE txtCatID LIKE '%Cat07'")

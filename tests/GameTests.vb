@@ -129,6 +129,18 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub NoToTheExitQuestionKeepsTheGameOnTheBoard()
+        AddSubject("Planets")
+        Dim board As Jeopardy = StartGame("Reds", "Blues")
+        Score(board.cmdCat1Val1, 1)
+        AnswerMessage("No")
+        board.Close()
+        Pump()
+        Assert.Equal({"True", "Reds" & vbCrLf & "$100"}, Texts({board.Visible, board.lblTeam01.Text}))
+        Assert.Null(OpenForm(Of JeopardyOptions)())
+    End Sub
+
+    <Fact>
     Public Sub AReturningChampionChosenOnTheSetupFormReachesTheBoard()
         AddSubject("Planets")
         Execute("INSERT INTO tblTeamWinnings (txtTeam, curTotal) VALUES ('Asteroids', 200), ('Comets', 900)")
