@@ -404,8 +404,8 @@ ErrHnd:
             For Each tp As TabPage In .TabPages
                 For Each i As Control In tp.Controls
                     If TypeOf (i) Is TextBox Then
-                        ' The box is picked by having selected text, not by focus.
-                        If DirectCast(i, TextBox).SelectedText <> "" Then
+                        ' The box is the one that has the focus, as for Paste and Undo.
+                        If DirectCast(i, TextBox).ContainsFocus AndAlso DirectCast(i, TextBox).SelectedText <> "" Then
                             Clipboard.SetDataObject(DirectCast(i, TextBox).SelectedText)
                             Exit Sub
                         End If
@@ -428,7 +428,7 @@ ErrHnd:
                 For Each i As Control In tp.Controls
                     If TypeOf (i) Is TextBox Then
                         With DirectCast(i, TextBox)
-                            If .SelectedText <> "" Then
+                            If .ContainsFocus AndAlso .SelectedText <> "" Then
                                 Clipboard.SetDataObject(.SelectedText)
                                 ' Assigning Nothing to SelectedText removes the selection once it
                                 ' is on the clipboard.
@@ -476,6 +476,45 @@ ErrHnd:
                 Next
             End With
         End If
+
+    End Sub
+
+    Private Function Picture_Button() As Button
+        'PURPOSE: the picture button of the box the picture menu was opened on
+        'NOTES: oleQ01Cat01 -> cmdPicQ1C1
+        Dim strName As String = mnuPicture.SourceControl.Name
+
+        Return tabJeopardy.Controls.Find("cmdPic" & strName.Substring(3, 1) & CInt(strName.Substring(4, 2)) & _
+                                         "C" & CInt(strName.Substring(9)), True)(0)
+
+    End Function
+
+    Private Sub mnuInsertPic_Click(ByVal sender As System.Object, _
+                            ByVal e As System.EventArgs) _
+                            Handles mnuInsertPic.Click
+        'PURPOSE: attach a picture to an empty box, as its picture button does
+
+        If DirectCast(mnuPicture.SourceControl, PictureBox).Image Is Nothing Then Picture_Button().PerformClick()
+
+    End Sub
+
+    Private Sub mnuPicCopy_Click(ByVal sender As System.Object, _
+                            ByVal e As System.EventArgs) _
+                            Handles mnuPicCopy.Click
+        'PURPOSE: to copy the box's picture to the clipboard
+
+        With DirectCast(mnuPicture.SourceControl, PictureBox)
+            If .Image IsNot Nothing Then Clipboard.SetImage(.Image)
+        End With
+
+    End Sub
+
+    Private Sub mnuPicDelete_Click(ByVal sender As System.Object, _
+                            ByVal e As System.EventArgs) _
+                            Handles mnuPicDelete.Click
+        'PURPOSE: remove the box's picture, as its picture button does
+
+        If DirectCast(mnuPicture.SourceControl, PictureBox).Image IsNot Nothing Then Picture_Button().PerformClick()
 
     End Sub
 

@@ -249,6 +249,10 @@ L1:
             bolSaved = False
             bolSaved = Save_Jeopardy(True, False)
             If bolSaved Then
+                ' The new subject's rows are added to an empty recordset.
+                rstData = New ADODB.Recordset
+                rstData.CursorLocation = ADODB.CursorLocationEnum.adUseClient
+                rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble FROM tblCatagories WHERE txtTwoPartId = 'c'", cnn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 cboSubjGroup.Visible = True
                 cboSubjGroup.Text = strSubjGroup
                 cboSubjGroup.Items.Add(strSubjGroup)
@@ -258,15 +262,16 @@ L1:
             End If
         Else
             If Not bolToggle Then
+                ' The focus and the close wait until the click that moved the focus is handled.
                 If MessageBox.Show("You must enter a valid Subject Title prior to entering the data fields, do you wish to continue?", "Error", MessageBoxButtons.YesNo) = DialogResult.Yes Then
-                    txtSubjGroup.Focus()
+                    BeginInvoke(New MethodInvoker(AddressOf txtSubjGroup.Focus))
                     ' Setting bolToggle stops the prompt from showing again on the next focus
                     ' loss.
                     bolToggle = True
                 Else
                     ' Declining closes this form; JeopardyEdit_Closed then saves and opens the
                     ' main form.
-                    Me.Close()
+                    BeginInvoke(New MethodInvoker(AddressOf Close))
                 End If
             End If
         End If

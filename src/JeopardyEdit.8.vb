@@ -61,11 +61,9 @@ Partial Public Class JeopardyEdit
                 txtSubjGroup.Focus()
                 chkTwoPart.Checked = False
                 mnuDeleteRec.Enabled = False
-                ' The first subject's rows are added to an empty recordset, in part "a".
+                ' The first subject's rows go in part "a"; their recordset opens once the title
+                ' is saved (txtSubjGroup_LostFocus).
                 strPartSelect = "a"
-                rstData = New ADODB.Recordset
-                rstData.CursorLocation = ADODB.CursorLocationEnum.adUseClient
-                rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble FROM tblCatagories WHERE txtTwoPartId = 'c'", cnn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 ' This skips the Team form setup, Check_TwoPart and Load_JeopardyEdit, and leaves
                 ' bolSaved and bolChkDisable at False.
                 GoTo NormalExit

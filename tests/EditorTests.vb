@@ -142,28 +142,54 @@ Public Class EditorTests
         Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories WHERE lngFamKey = 1").Rows(0)(0)))
     End Sub
 
+    ''' <summary>A left mouse click into the box, handed to it as the message loop does.</summary>
+    Private Shared Sub ClickInto(ByVal box As Control)
+        For Each msg As Integer In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, msg, New IntPtr(1), New IntPtr(&H50005))})
+        Next
+        Pump()
+    End Sub
+
     <Fact>
-    Public Sub DecliningTheTitlePromptGoesBackToOneMainMenu()
+    Public Sub TitlePromptTakesTheFocusBackOnYesAndGoesBackToOneMainMenuOnNo()
         Dim ed As JeopardyEdit = OpenEditor()
+        AnswerMessage("Yes")
+        ClickInto(ed.txtQ01Cat01)
+        Assert.True(ed.txtSubjGroup.Focused)
+        ed.Close()
+
+        OpenForm(Of JeopardyMain)().cmdEdit.PerformClick()
+        ed = OpenForm(Of JeopardyEdit)()
         AnswerMessage("No")
-        TypeTitle(ed, "")
+        ClickInto(ed.txtQ01Cat01)
         Assert.True(ed.IsDisposed)
         Assert.Single(Application.OpenForms.OfType(Of JeopardyMain)())
     End Sub
 
     <Fact>
-    Public Sub EditMenuCutsCopiesPastesAndUndoes()
+    Public Sub LeavingTheEditorBeforeTheFirstTitleStoresNoRows()
+        ' The title box loses the focus as the editor closes, which asks for a title.
+        AnswerMessage("No")
+        OpenEditor().mnuClose.PerformClick()
+        Pump()
+        Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuCutsAndCopiesTheBoxInUsePastesAndUndoes()
         AddSubject("Planets")
         Dim ed As JeopardyEdit = OpenEditor()
-        ed.txtQ01Cat01.Text = "Mars Venus"
-        ed.txtQ01Cat01.Select(0, 4)
-        ed.txtQ01Cat02.Text = "Pluto"
-        ed.txtQ01Cat02.Select(0, 5)
+        ed.txtQ01Cat01.Select(0, 1)
+        ed.tabJeopardy.SelectedIndex = 1
+        ed.txtA01Cat02.Text = "Mars"
+        ed.txtA01Cat02.Focus()
+        ed.txtA01Cat02.SelectAll()
         ed.mnuCopy.PerformClick()
         Assert.Equal("Mars", Clipboard.GetText())
         ed.mnuCut.PerformClick()
-        Assert.Equal({" Venus", "Pluto"}, Texts({ed.txtQ01Cat01.Text, ed.txtQ01Cat02.Text}))
+        Assert.Equal({"Q 1.1a", ""}, Texts({ed.txtQ01Cat01.Text, ed.txtA01Cat02.Text}))
 
+        ed.tabJeopardy.SelectedIndex = 0
         ed.txtA01Cat01.Focus()
         ed.txtA01Cat01.Select(ed.txtA01Cat01.TextLength, 0)
         ed.mnuPaste.PerformClick()

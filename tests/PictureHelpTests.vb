@@ -46,6 +46,24 @@ Public Class PictureHelpTests
     End Sub
 
     <Fact>
+    Public Sub PictureBoxMenuInsertsCopiesAndDeletesThePictureOfItsBox()
+        AddSubject("Planets")
+        Dim ed As JeopardyEdit = EditorTests.OpenEditor()
+        Dim box As PictureBox = ed.Controls.Find("oleA05Cat01", True)(0)
+        ' The box the menu was opened on, as a right-click on it sets it.
+        GetType(ContextMenu).GetField("src_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(ed.mnuPicture, box)
+        ChooseFileWhenAsked(MakePicture(IO.Path.Combine(Folder, "globe.jpg")))
+        ed.mnuInsertPic.PerformClick()
+        Assert.Equal({"1C1A5a.jpg", "True"}, Texts({Execute("SELECT txtAnsOle FROM tblCatagories WHERE lngAutoID = 5").Rows(0)(0), box.Image IsNot Nothing}))
+
+        ed.mnuPicCopy.PerformClick()
+        Assert.True(Clipboard.ContainsImage())
+        ed.mnuPicDelete.PerformClick()
+        Assert.Null(box.Image)
+        Assert.Equal(DBNull.Value, Execute("SELECT txtAnsOle FROM tblCatagories WHERE lngAutoID = 5").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub QuestionsPictureShowsWhenItIsPlayed()
         AddSubject("Planets")
         MakePicture(IO.Path.Combine(Folder, "Pictures", "1C1Q1a.jpg"))
