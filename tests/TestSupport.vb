@@ -3,6 +3,39 @@ Imports Mono.Data.Sqlite
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
+''' Holds the finalizer thread while a test runs. Under Mono, libgdiplus can free a font twice
+''' when the finalizer deletes one while a form draws text, which aborts the test run. Between
+''' tests, with no form drawing, the waiting finalizers run and the thread is held again.
+''' </summary>
+Friend NotInheritable Class FinalizerGate
+    Private Shared ReadOnly s_Open As New Threading.ManualResetEvent(False)
+
+    Shared Sub New()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() s_Open.Set()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() s_Open.Set()
+    End Sub
+
+    Protected Overrides Sub Finalize()
+        s_Open.WaitOne()
+    End Sub
+
+    Public Shared Sub Cycle()
+        s_Open.Set()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        s_Open.Reset()
+        Arm()
+        GC.Collect()
+    End Sub
+
+    ' A gate that nothing holds: the next collection hands it to the finalizer thread, which waits.
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Shared Sub Arm()
+        Dim gate As New FinalizerGate
+    End Sub
+End Class
+
+''' <summary>
 ''' Every test runs in a new run folder: a fresh Data.dat made from the shipped schema, the icons,
 ''' Tutorial/ and an empty Pictures/, as the program finds them in its current directory.
 ''' </summary>
@@ -13,6 +46,7 @@ Public MustInherit Class RunFolderTest
     Private ReadOnly m_OldDirectory As String
 
     Protected Sub New()
+        FinalizerGate.Cycle()
         Dim binFolder As String = AppDomain.CurrentDomain.BaseDirectory
         Folder = IO.Path.Combine(IO.Path.GetTempPath(), "JeopardyTut." & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Pictures"))
