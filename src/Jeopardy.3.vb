@@ -95,33 +95,33 @@ Partial Public Class Jeopardy
         '
         'Open the catagories for the first part of the game...
         Select Case lngSubjectID
-            ' The number of leading txtCatID characters compared is the subject ID's digit count:
-            ' one character under 10, two under 100, and so on. IDs of 10000 or more match no
-            ' case and open no recordset.
+            ' The leading txtCatID characters compared are the subject ID's digits and "Cat", so
+            ' subject 4 takes "4Cat01" but not "42Cat01". IDs of 10000 or more match no case and
+            ' open no recordset.
             Case Is < 10
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],1) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],4) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             Case Is < 100
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],2) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],5) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             Case Is < 1000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],3) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],6) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             Case Is < 10000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],4) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'a' AND Left([txtCatID],7) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         End Select
         'Default to the first part of the game...
         strPhase = "a"
@@ -269,7 +269,8 @@ Leave:
         Exit Function
         '
 ErrorHandler:
-        ' The result is never set on this path, so an error also returns False.
+        ' An error leaves the board half filled, which counts as no board.
+        Load_Data = True
         Resume Leave
     End Function
     '
@@ -370,26 +371,26 @@ ErrorHandler:
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],1) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],4) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             Case Is < 100
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],2) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],5) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             Case Is < 1000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],3) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],6) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
             Case Is < 10000
                 rst.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory" & _
                     ", curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble" & _
                     " FROM tblCatagories" & _
-                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],4) = '" & lngSubjectID.ToString & _
-                    "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    " WHERE  txtTwoPartId = 'b' AND Left([txtCatID],7) = '" & lngSubjectID.ToString & _
+                    "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         End Select
         With rst
             ' Round two has no rows: go to the final if one was found in this round, else end the
@@ -405,8 +406,8 @@ ErrorHandler:
             Else
                 'Will have to re-use the event procedure already created that loads the spreadsheet from the data...
                 Dim bolDone As Boolean = Load_Data()
-                ' True means round two has fewer than 30 rows, so the saved final question is used
-                ' in its place.
+                ' True means round two has fewer than 30 rows or failed to load, so the saved final
+                ' question is used in its place.
                 If bolDone Then
                     bolFinal_Jeop = Final_Jeopardy()
                     Exit Sub

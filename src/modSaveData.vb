@@ -4,7 +4,7 @@ Module modSaveData
 	
 	''' <summary>
 	''' Writes one tblMatch row for the finished match, then adds or updates one tblTeamWinnings row
-	''' per playing team. Any error jumps to LocalError and the sub ends with no message. Rows
+	''' per playing team. Any error jumps to LocalError, which shows it and ends the sub. Rows
 	''' already written stay saved.
 	''' </summary>
 	Public Sub Save_Data()
@@ -131,6 +131,7 @@ LocalClose:
         Exit Sub
 
 LocalError:
+        MessageBox.Show("Err # " & CStr(Err.Number) & "  Err Desc:  " & Err.Description, "Error")
         ' Resume clears the error state, so the error path also leaves through LocalClose.
         Resume LocalClose
         

@@ -81,6 +81,22 @@ Public Class FinalTests
     End Sub
 
     <Fact>
+    Public Sub AMatchWhoseWinningsCannotBeSavedSaysSo()
+        AddSubject("Planets")
+        ' A winnings row left without a team name in the history makes the save fail.
+        Execute("INSERT INTO tblTeamWinnings (curTotal) VALUES (5)")
+        Dim board As Jeopardy = StartGame("A", "B")
+        Dim message As String = Nothing
+        Answer(Of JeopardyFinal)(Sub(f)
+                                     f.cmdViewQuest.PerformClick()
+                                     Answer(Of Form)(Sub(box) message = box.Text, "MessageBoxForm")
+                                     f.cmdReturn.PerformClick()
+                                 End Sub)
+        PlayOut(board)
+        Assert.Equal("Error", message)
+    End Sub
+
+    <Fact>
     Public Sub ATwoTeamMatchAfterAThreeTeamGameStoresNoThirdName()
         AddSubject("Planets")
         AnswerMessage("Yes")

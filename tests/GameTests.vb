@@ -57,9 +57,11 @@ Public Class GameTests
 
     <Fact>
     Public Sub GamesWithTwoAndFourTeamsShowTheBoardAndStartAtZero()
-        ' Subject 9 is the last one-digit id: its rows are "9Cat01" ...
+        ' Subject 9 is the last one-digit id: its rows are "9Cat01" ..., not subject 90's "90Cat01" ...
         Execute("INSERT INTO sqlite_sequence (name, seq) VALUES ('tblSubjectName', 8)")
         AddSubject("Planets")
+        Execute("UPDATE sqlite_sequence SET seq = 89 WHERE name = 'tblSubjectName'")
+        Execute("UPDATE tblCatagories SET txtCatagory = 'Other' WHERE lngFamKey = @p0", AddSubject("Stars"))
         Dim board As Jeopardy = StartGame("Reds", "Blues")
         Assert.Equal({"Planets", "Cat 1a", "Cat 6a", "100", "500", "Reds" & vbCrLf & "$0", "Blues" & vbCrLf & "$0"},
                      {board.Text, board.lblCat01.Text, board.lblCat06.Text, board.cmdCat1Val1.Text, board.cmdCat6Val5.Text, board.lblTeam01.Text, board.lblTeam02.Text})
