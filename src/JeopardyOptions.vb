@@ -168,8 +168,10 @@ ErrorHandler:
                     Case 0
                         lblTeam03.Visible = False
                         txtTeam03.Visible = False
+                        cboTeam03.Visible = False
                         lblTeam04.Visible = False
                         txtTeam04.Visible = False
+                        cboTeam04.Visible = False
                         bytTeamCount = 2
                         If bolRTN Then
                             mnuRtn01.Enabled = True
@@ -180,8 +182,10 @@ ErrorHandler:
                     Case 1
                         lblTeam03.Visible = True
                         txtTeam03.Visible = True
+                        cboTeam03.Visible = False
                         lblTeam04.Visible = False
                         txtTeam04.Visible = False
+                        cboTeam04.Visible = False
                         bytTeamCount = 3
                         If bolRTN Then
                             mnuRtn01.Enabled = True
@@ -192,8 +196,10 @@ ErrorHandler:
                     Case 2
                         lblTeam03.Visible = True
                         txtTeam03.Visible = True
+                        cboTeam03.Visible = False
                         lblTeam04.Visible = True
                         txtTeam04.Visible = True
+                        cboTeam04.Visible = False
                         bytTeamCount = 4
                         If bolRTN Then
                             mnuRtn01.Enabled = True

@@ -199,7 +199,7 @@ Public Class JeopardyQuest
             bolDisplayAnsPic = False
         Else
             'ole file available, set the show ans at the right most section
-            bolDisplayAnsPic = True
+            bolDisplayAnsPic = IO.File.Exists(String.Concat(Pic_Path(), strAnswerPic))
         End If
 
 ExitHere:

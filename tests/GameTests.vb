@@ -85,6 +85,8 @@ Public Class GameTests
     Public Sub ATileScoresItsValueOnCorrectAndTakesItOffOnWrong()
         AddSubject("Planets")
         Execute("UPDATE tblCatagories SET txtQuestOle = 'q.png', txtAnsOle = 'a.png' WHERE txtCatID LIKE '%Cat02' AND bytSubSort = 3")
+        ' Category 1's answer pictures are missing: the answers show without them.
+        Execute("UPDATE tblCatagories SET txtAnsOle = 'gone.png' WHERE txtCatID LIKE '%Cat01'")
         For Each name As String In {"q.png", "a.png"}
             MakePicture(IO.Path.Combine(Folder, "Pictures", name))
         Next
@@ -103,11 +105,13 @@ Public Class GameTests
                                     q.cmdTeam01.PerformClick()
                                     q.cmdWrong01.PerformClick()
                                     q.cmdReturn.PerformClick()
-                                    seen = {q.lblAnswer.Visible}
+                                    seen = {q.lblAnswer.Visible, q.cmdTeam02.Enabled}
                                     q.cmdReturn.PerformClick()
                                 End Sub)
-        Assert.Equal({True}, seen)
+        Assert.Equal({True, False}, seen)
         Assert.Equal({"", "False", "Reds" & vbCrLf & "$-100"}, Texts({board.cmdCat1Val1.Text, board.cmdCat1Val1.Enabled, board.lblTeam01.Text}))
+        Score(board.cmdCat1Val2, 2)
+        Assert.Equal("Blues" & vbCrLf & "$500", board.lblTeam02.Text)
     End Sub
 
     <Fact>
