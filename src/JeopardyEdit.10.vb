@@ -167,6 +167,9 @@ Partial Public Class JeopardyEdit
                                 ' the copied file stays locked until the image is released.
                                 DirectCast(i, PictureBox).Image = Image.FromFile(strOldPicPath)
                             Else
+                                ' Disposing the image releases its file, so that a picture can be
+                                ' copied to the same name again.
+                                DirectCast(i, PictureBox).Image.Dispose()
                                 DirectCast(i, PictureBox).Image = Nothing
                             End If
                             Exit For
@@ -274,17 +277,18 @@ ErrHnd:
             rstData = New Recordset
             rstData.CursorLocation = CursorLocationEnum.adUseClient
 
-            ' The Left length equals the number of digits in lngSubjectID, so txtCatID must begin
-            ' with the subject id. For id 42 this compares Left([txtCatID],2) with '42'. Ids of
-            ' 10000 or more match no case and open nothing.
+            ' The Left length equals the number of digits in lngSubjectID plus three, so txtCatID
+            ' must begin with the subject id and "Cat". For id 42 this compares Left([txtCatID],5)
+            ' with '42Cat', which "420Cat01" does not match. Ids of 10000 or more match no case and
+            ' open nothing.
             Select Case lngSubjectID
                 Case Is < 10
                     rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, " & _
                                  "txtCatID, txtCatagory, curQuestValue, memQuestion, " & _
                                  "txtQuestOle, memAnswer, txtAnsOle, chkDouble " & _
                                  "FROM tblCatagories WHERE  txtTwoPartId = '" & _
-                                 strPartSelect & "' AND Left([txtCatID],1) = '" & _
-                                 lngSubjectID.ToString & "' " & _
+                                 strPartSelect & "' AND Left([txtCatID],4) = '" & _
+                                 lngSubjectID.ToString & "Cat' " & _
                                 "ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, _
                                 LockTypeEnum.adLockOptimistic)
 
@@ -293,8 +297,8 @@ ErrHnd:
                                  "txtCatID, txtCatagory, curQuestValue, memQuestion, " & _
                                  "txtQuestOle, memAnswer, txtAnsOle, chkDouble " & _
                                  "FROM tblCatagories WHERE  txtTwoPartId = '" & _
-                                 strPartSelect & "' AND Left([txtCatID],2) = '" & _
-                                 lngSubjectID.ToString & "' " & _
+                                 strPartSelect & "' AND Left([txtCatID],5) = '" & _
+                                 lngSubjectID.ToString & "Cat' " & _
                                 "ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, _
                                 LockTypeEnum.adLockOptimistic)
 
@@ -303,8 +307,8 @@ ErrHnd:
                                  "txtCatID, txtCatagory, curQuestValue, memQuestion, " & _
                                  "txtQuestOle, memAnswer, txtAnsOle, chkDouble " & _
                                  "FROM tblCatagories WHERE  txtTwoPartId = '" & _
-                                 strPartSelect & "' AND Left([txtCatID],3) = '" & _
-                                 lngSubjectID.ToString & "' " & _
+                                 strPartSelect & "' AND Left([txtCatID],6) = '" & _
+                                 lngSubjectID.ToString & "Cat' " & _
                                 "ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, _
                                 LockTypeEnum.adLockOptimistic)
 
@@ -313,8 +317,8 @@ ErrHnd:
                                  "txtCatID, txtCatagory, curQuestValue, memQuestion, " & _
                                  "txtQuestOle, memAnswer, txtAnsOle, chkDouble " & _
                                  "FROM tblCatagories WHERE  txtTwoPartId = '" & _
-                                 strPartSelect & "' AND Left([txtCatID],4) = '" & _
-                                 lngSubjectID.ToString & "' " & _
+                                 strPartSelect & "' AND Left([txtCatID],7) = '" & _
+                                 lngSubjectID.ToString & "Cat' " & _
                                 "ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, _
                                 LockTypeEnum.adLockOptimistic)
 
@@ -463,8 +467,7 @@ ErrHnd:
                         If TypeOf (i) Is TextBox Then
                             With DirectCast(i, TextBox)
                                 If .ContainsFocus Then
-                                    ' Save text at start of the paste point.
-                                    .SelectionStart = .SelectionStart + .SelectionLength
+                                    ' The pasted text replaces the selection, if any.
                                     .Paste()
                                     bolPasteDone = True
                                     Exit For

@@ -94,6 +94,8 @@ L1:
                 ElseIf TypeOf ctl Is CheckBox Then
                     CType(ctl, CheckBox).Checked = False
                 ElseIf TypeOf ctl Is PictureBox Then
+                    ' The old picture is disposed, which releases its file.
+                    If CType(ctl, PictureBox).Image IsNot Nothing Then CType(ctl, PictureBox).Image.Dispose()
                     CType(ctl, PictureBox).Image = Nothing
                 ElseIf TypeOf ctl Is Button Then
                     tstrVal = ctl.Name

@@ -28,26 +28,27 @@ Partial Public Class JeopardyEdit
 		' for.
 		rstData.CursorLocation = CursorLocationEnum.adUseClient
 		
-		' A category ID begins with the subject number in decimal, so the number of leading
-		' characters compared must equal the digit count of lngSubjectID. Example: subject 42
-		' takes the "< 100" branch and matches IDs "421" through "427" through Left([txtCatID],2)
-		' = '42'. A subject of 10000 or more matches no branch, so rstData is never opened and the
-		' EOF test below raises an error that returns True.
+		' A category ID begins with the subject number in decimal and then "Cat", so the number
+		' of leading characters compared is the digit count of lngSubjectID plus three. Example:
+		' subject 42 takes the "< 100" branch and matches "42Cat01" through "42Cat07" through
+		' Left([txtCatID],5) = '42Cat', but not "420Cat01". A subject of 10000 or more matches no
+		' branch, so rstData is never opened and the EOF test below raises an error that returns
+		' True.
 		Select Case lngSubjectID
 			Case Is < 10
 				' Single quotes in strPartSelect are doubled so the part ID stays inside its SQL
 				' string literal. Rows come back in lngAutoID order, and the loop below places
 				' each question by that order alone.
-				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],1) = '" & lngSubjectID.ToString & "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],4) = '" & lngSubjectID.ToString & "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 				
 			Case Is < 100
-				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],2) = '" & lngSubjectID.ToString & "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],5) = '" & lngSubjectID.ToString & "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 				
 			Case Is < 1000
-				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],3) = '" & lngSubjectID.ToString & "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],6) = '" & lngSubjectID.ToString & "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 				
 			Case Is < 10000
-				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],4) = '" & lngSubjectID.ToString & "' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+				rstData.Open("SELECT lngAutoID, lngFamKey, txtTwoPartId, bytSubSort, txtCatID, txtCatagory, " & "curQuestValue, memQuestion, txtQuestOle, memAnswer, txtAnsOle, chkDouble " & "FROM tblCatagories " & "WHERE  txtTwoPartId = '" & Replace(strPartSelect, "'", "''") & "' AND Left([txtCatID],7) = '" & lngSubjectID.ToString & "Cat' ORDER BY lngAutoID ", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 				
 		End Select
 		With rstData
@@ -69,7 +70,7 @@ Partial Public Class JeopardyEdit
 					' Convert.ToString turns a Null txtCatID into an empty string. Substring(-1)
 					' on that then throws, which ends the load through MyError.
 					strCatID = System.Convert.ToString(.Fields("txtCatID").Value)
-					' The last character is the category number. Example: "427" gives "7", the
+					' The last character is the category number. Example: "42Cat07" gives "7", the
 					' shared final question. A last character outside "1" to "7" matches no case,
 					' and the row is skipped.
 					strCatID = strCatID.Substring(strCatID.Length - 1)
@@ -1463,7 +1464,7 @@ Partial Public Class JeopardyEdit
 						' Category 7 has no slot counter, value or double flag, so every such row
 						' writes the same controls and the last one in lngAutoID order wins. It
 						' leaves blnCatSwitch and intSwitch alone. Its row is found by the same
-						' subject prefix, so it needs an ID such as "427" for subject 42.
+						' subject prefix, so it needs an ID such as "42Cat07" for subject 42.
 						Case "7"
 							'Common Categories
 							'-------------------------------------------------------

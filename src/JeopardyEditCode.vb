@@ -7,8 +7,8 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Writes the subject record, the 31 board rows of the current part, or both, depending on the
     ''' two flags. Returns True only when every requested step finished. Returns False when the
-    ''' title check fails or any run-time error occurs. With both flags False nothing is touched and
-    ''' True is returned.
+    ''' title check fails, a point value is not a number or any run-time error occurs. With both
+    ''' flags False nothing is touched and True is returned.
     ''' </summary>
     Private Function Save_Jeopardy(ByVal bolModSubj As Boolean, ByVal bolModData As Boolean) As Boolean
         ' Every error from here on, including ADO errors inside the loop, jumps to L2 and returns
@@ -16,6 +16,7 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
         ' started with AddNew or edited but not yet updated is left pending on the recordset.
         On Error GoTo L2
         Dim ii As Integer
+        Dim bolNewRow As Boolean
 
         ' The title comes from the text box for a new subject and from the combo box for an
         ' existing one, so the caller must set bolNewRec before this runs. Only an empty string
@@ -31,7 +32,7 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
             Else
                 If Me.cboSubjGroup.Text = vbNullString Then
                     MessageBox.Show("You must have a valid Subject Title", "Error", MessageBoxButtons.OK)
-                    Me.txtSubjGroup.Focus()
+                    Me.cboSubjGroup.Focus()
                     GoTo L2
                 End If
             End If
@@ -42,9 +43,9 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                     .Fields("txtSubjectName").Value = txtSubjGroup.Text
                     .Fields("chkTwoPart").Value = chkTwoPart.Checked
                     .Update()
-                    ' This path sets bolNewRec but leaves bolSaved as it was. When bolModData is
-                    ' True, the data section below reassigns bolNewRec anyway.
-                    bolNewRec = True
+                    ' As below, the subject now counts as saved and existing.
+                    bolSaved = True
+                    bolNewRec = False
                 Else
                     ' Once bolSaved is True, the subject record is not written again. Later calls
                     ' only read its id and name below.
@@ -78,14 +79,24 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
         ' When bolModSubj is False, lngSubjectID keeps whatever an earlier call left in it, and
         ' every board row below is keyed to that value.
         If bolModData Then
+            ' Every point value must be a number before any board row is written, so that a typing
+            ' error neither stops the save part way nor is stored.
+            For Each tp As TabPage In tabJeopardy.TabPages
+                For Each ctl As Control In tp.Controls
+                    If ctl.Name.StartsWith("dec") AndAlso ctl.Text <> vbNullString AndAlso Not IsNumeric(ctl.Text) Then
+                        MessageBox.Show("The point value " & ctl.Text & " is not a number", "Error", MessageBoxButtons.OK)
+                        GoTo L2
+                    End If
+                Next
+            Next
             With rstData
                 ' An empty board recordset means all 31 rows are appended with AddNew. Otherwise
-                ' the existing rows are overwritten, starting from the first. bolNewRec is reused
-                ' here, so after a data save it describes the board rows, not the subject.
+                ' the existing rows are overwritten, starting from the first. bolNewRow describes
+                ' the board rows; bolNewRec keeps describing the subject.
                 If .EOF And .BOF Then
-                    bolNewRec = True
+                    bolNewRow = True
                 Else
-                    bolNewRec = False
+                    bolNewRow = False
                     ' Existing rows are overwritten by position, not by key. The recordset must
                     ' hold the 31 rows of this subject and part in board order: five rows of
                     ' category 1, then category 2, and so on, with the final question last. With
@@ -99,7 +110,7 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                Do
                     ' For appended rows a fresh record is started on each pass. For existing rows
                     ' the fields below overwrite the record that MoveNext left current.
-                    If bolNewRec Then .AddNew()
+                    If bolNewRow Then .AddNew()
                     'Set up the identifier for the record
                     If strPartSelect = "a" Then
                         ' Part "a" rows get ids 1 to 31 and any other part gets 32 to 62. For
@@ -136,8 +147,8 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                     ' the controls and the default values differ.
                     Select Case ii
                         Case 1
-                            ' curQuestValue takes the box text as typed, with no numeric check
-                            ' here. An empty box gives the default of position times 100 in part
+                            ' curQuestValue takes the box text as typed, checked to be a number
+                            ' above. An empty box gives the default of position times 100 in part
                             ' "a" and position times 1000 otherwise. For example, the third
                             ' question of a category gets 300 or 3000.
                             If Me.dec01Cat01.Text <> vbNullString Then

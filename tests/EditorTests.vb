@@ -71,6 +71,9 @@ Public Class EditorTests
         Dim ed As JeopardyEdit = OpenEditor()
         Choose(ed, "Rivers")
         ed.mnuNew.PerformClick()
+        ' Saves before the title is typed leave the new subject new.
+        ed.mnuSave.PerformClick()
+        ed.mnuSave.PerformClick()
         TypeTitle(ed, "Oceans")
         FillBoard(ed, "O")
         ed.mnuSave.PerformClick()
@@ -91,6 +94,11 @@ Public Class EditorTests
         Dim ed As JeopardyEdit = OpenEditor()
         Assert.Equal("Cat 7a", ed.txtTitleCat07.Text)
         ed.txtQ01Cat01.Text = "Red planet?"
+        ed.dec02Cat01.Text = "2x0"
+        AnswerMessage("OK")
+        ed.mnuSave.PerformClick()
+        ' A point value that is not a number stores no row at all.
+        Assert.Equal({"Q 1.1a", "200"}, Texts(Execute("SELECT (SELECT memQuestion FROM tblCatagories WHERE lngAutoID = 1), (SELECT CAST(curQuestValue AS TEXT) FROM tblCatagories WHERE lngAutoID = 2)").Rows(0).ItemArray))
         ed.dec02Cat01.Text = "250"
         ed.chkC1Dbl3.Checked = True
         ed.mnuSave.PerformClick()
@@ -127,14 +135,18 @@ Public Class EditorTests
 
     <Fact>
     Public Sub DeletedSubjectLeavesTheListAndAnotherOpens()
+        ' Subject 12's category ids begin with the id of subject 1, which is opened and deleted.
         AddSubject("Planets", True)
-        AddSubject("Rivers")
-        Execute("UPDATE tblCatagories SET memQuestion = 'Nile?' WHERE lngFamKey = 2 AND lngAutoID = 1")
+        Execute("UPDATE sqlite_sequence SET seq = 11 WHERE name = 'tblSubjectName'")
+        AddSubject("Rivers", True)
+        Execute("UPDATE tblCatagories SET memQuestion = 'Nile?' WHERE lngFamKey = 12 AND lngAutoID = 1")
         Dim ed As JeopardyEdit = OpenEditor()
+        Assert.Equal("Q 1.2a", ed.txtQ02Cat01.Text)
         AnswerMessage("Yes")
         ed.mnuDeleteRec.PerformClick()
 
         Assert.Equal(0L, CLng(Execute("SELECT COUNT(*) FROM tblSubjectName WHERE lngAutoID = 1").Rows(0)(0)))
+        Assert.Equal(62L, CLng(Execute("SELECT COUNT(*) FROM tblCatagories WHERE lngFamKey = 12").Rows(0)(0)))
         Assert.Equal({"Rivers"}, Texts(ed.cboSubjGroup.Items))
         Choose(ed, "Rivers")
         Assert.Equal("Nile?", ed.txtQ01Cat01.Text)
@@ -196,5 +208,8 @@ Public Class EditorTests
         Assert.Equal("A 1.1aMars", ed.txtA01Cat01.Text)
         ed.mnuUndo.PerformClick()
         Assert.Equal("A 1.1a", ed.txtA01Cat01.Text)
+        ed.txtA01Cat01.Select(0, 2)
+        ed.mnuPaste.PerformClick()
+        Assert.Equal("Mars1.1a", ed.txtA01Cat01.Text)
     End Sub
 End Class
