@@ -55,8 +55,7 @@ Err_Handler:
     Private Function Load_Grid(ByVal bolDefault As Boolean) As Boolean
         On Error GoTo Err_Handler
 
-        ' This drops every row, including unsaved edits, so switching views discards pending
-        ' changes of the view being left.
+        ' This drops every row, including unsaved edits, so the view switch saves them first.
         ds.Clear()
 
         If bolDefault = True Then
@@ -132,6 +131,8 @@ Err_Handler:
         End If
 
         Dim bolStatus As Boolean
+        ' Edits of the view being left are saved as on closing, before Load_Grid drops them.
+        Save_Changes()
         bolStatus = Load_Grid(bolReset)
         bolStatus = Set_Columns(bolReset)
 
@@ -150,6 +151,8 @@ Err_Handler:
         On Error GoTo Err_Handler
 
         'Finalize the updates in the database.
+        ' The row the grid is editing is ended first, so that its edit is among the changes.
+        objMatch.BindingContext(ds, member).EndCurrentEdit()
         Dim lngAmount As Long = da.Update(ds, member)
 
         Return lngAmount
@@ -290,6 +293,7 @@ Err_Handler:
 
     Private Sub HistDataGrid_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         'Lastly, check to see if any changes have not been saved.
+        objMatch.BindingContext(ds, member).EndCurrentEdit()
         If ds.HasChanges = True Then
             Dim lngAmount As Long = Save_Changes()
 

@@ -32,6 +32,8 @@ Public Class JeopardyPrint
 
         With rst
             If .EOF And .BOF Then
+                ' No subject to print, so Continue stays off.
+                cmdContinue.Enabled = False
             Else
                 .MoveFirst()
 
@@ -71,7 +73,7 @@ Main_Load_err:
 
 #End Region
 
-    Private Sub cboSubject_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSubject.SelectedIndexChanged
+    Private Sub cboSubject_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSubject.SelectedIndexChanged, cboSubject.TextChanged
         Dim bolFound As Boolean
         On Error GoTo Choice_err
         bolFound = False
@@ -122,7 +124,8 @@ Choice_err:
             Me.Close()
         End If
 End_Continue_Print:
-        ' Reached on every click, including when no report was opened.
+        ' Released only once the report has taken over; otherwise a later choice still needs them.
+        If bolExitMain Then Exit Sub
         rst = Nothing
         cnn = Nothing
         Exit Sub

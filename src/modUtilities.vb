@@ -299,9 +299,8 @@ Module modUtilities
                 Loop
             End If
         End With
-        ' On an empty category recordset MoveFirst raises an error. The function then jumps to
-        ' procError and returns False, even though the first pass skipped cleanly.
-        rstBothTemp.MoveFirst()
+        ' An empty category recordset has no first row to go back to; the loop below then skips.
+        If Not (rstBothTemp.EOF And rstBothTemp.BOF) Then rstBothTemp.MoveFirst()
         Do While Not rstBothTemp.EOF
             strNumber = rstBothTemp.Fields("txtCatID").Value
             Select Case CDbl(strNumber.Substring(strNumber.Length - 1))

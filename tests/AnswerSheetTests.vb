@@ -37,6 +37,23 @@ Public Class AnswerSheetTests
     End Sub
 
     <Fact>
+    Public Sub TypedSubjectNotInTheListWaitsUntilOneIsChosen()
+        AddSubject("Asteroids")
+        AddSubject("Rivers")
+        Dim print As JeopardyPrint = OpenPrintScreen()
+        ' The combo's own text box, which typing fills.
+        Dim typed As TextBox = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(print.cboSubject)
+        typed.Text = "Moons"
+        print.cmdContinue.PerformClick()
+        Assert.Equal(0, Count(Of AnsShtReport)())
+
+        print.cboSubject.SelectedItem = "Rivers"
+        print.cmdContinue.PerformClick()
+        Assert.Equal(1, Count(Of AnsShtReport)())
+        Assert.Equal("Rivers", Execute("SELECT txtSubjectName FROM tblTEMP").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub LeavingThePrintScreenOrTheSheetGoesBackOnce()
         AddSubject("Rivers")
         OpenPrintScreen().cmdCancel.PerformClick()

@@ -26,13 +26,19 @@ Public Class HistoryTests
     End Function
 
     <Fact>
-    Public Sub HistoryShowsMatchesAndWinningsAndSavesAnEdit()
+    Public Sub HistoryShowsMatchesAndWinningsAndSavesEdits()
         Dim hist As HistDataGrid = OpenHistory()
         Dim grid As DataGrid = hist.objMatch
         Assert.Equal({Today.ToString("d"), "Team 1", "300", "Team 2", "600", "2", "Planets"},
                      Texts({grid(0, 0), grid(0, 1), grid(0, 2), grid(0, 3), grid(0, 4), grid(0, 9), grid(0, 10)}))
 
-        hist.mnuViewSwitch.PerformClick()
+        grid.CurrentCell = New DataGridCell(0, 1)
+        grid(0, 1) = "Hawks"
+        grid.CurrentCell = New DataGridCell(0, 2)
+        Using CloseErrorBoxes()
+            hist.mnuViewSwitch.PerformClick()
+        End Using
+        Assert.Equal("Hawks", Execute("SELECT txtTeam01 FROM tblMatch").Rows(0)(0))
         Assert.Equal({"Team 2", "600", "True"}, Texts({grid(1, 1), grid(1, 2), grid(1, 3)}))
 
         grid.CurrentCell = New DataGridCell(1, 2)
