@@ -169,7 +169,7 @@ Partial Public Class JeopardyEdit
                             Else
                                 ' Disposing the image releases its file, so that a picture can be
                                 ' copied to the same name again.
-                                DirectCast(i, PictureBox).Image.Dispose()
+                                If DirectCast(i, PictureBox).Image IsNot Nothing Then DirectCast(i, PictureBox).Image.Dispose()
                                 DirectCast(i, PictureBox).Image = Nothing
                             End If
                             Exit For
