@@ -3,7 +3,7 @@ Partial Public Class JeopardyEdit
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart6()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeMenusAndForm()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(JeopardyEdit))
         '
         'oleQ01Cat07

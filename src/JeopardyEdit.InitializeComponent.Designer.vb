@@ -851,11 +851,11 @@ Partial Public Class JeopardyEdit
         Me.oleQ02Cat01.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.oleQ02Cat01.ContextMenu = Me.mnuPicture
         Me.oleQ02Cat01.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
+        Me.InitializeTabsCat01To02()
+        Me.InitializeTabsCat03To04()
+        Me.InitializeTabsCat04To05()
+        Me.InitializeTabsCat05To07()
+        Me.InitializeMenusAndForm()
     End Sub
 #End Region
 End Class

@@ -12,7 +12,7 @@ Partial Public Class JeopardyEdit
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeTabsCat01To02()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(JeopardyEdit))
         Me.oleQ02Cat01.Location = New System.Drawing.Point(752, 152)
         Me.oleQ02Cat01.Name = "oleQ02Cat01"

@@ -1,4 +1,0 @@
-Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
-End Class
