@@ -14,37 +14,37 @@ Partial Public Class JeopardyEdit
         'the Jeopardy Answer, as a part of the storage mechanism and reference process used by
         'the system.
         Dim Viewer As New ViewPicture
-        Dim SQLSelect As String
-        Dim PicReference As String
+        Dim strPictureCode As String
+        Dim strPicturePath As String
 
         'The fact that the Double Click Event was firwed indicates that the attachment control 
         'was clicked. See if a Picture is attached
-95:     If oleA05Cat06.Image Is Nothing Then Exit Sub   'No Picture present, Exit the Subroutine
-96:     ' A picture is attached
+        If oleA05Cat06.Image Is Nothing Then Exit Sub   'No Picture present, Exit the Subroutine
+        ' A picture is attached
         ' The key is the subject ID followed by a fixed category, answer and part suffix. For
         ' subject 12 in part a, the key is "12C6A5a".
         If strPartSelect = "a" Then
             'Use Part A as a literal, faster to process
-101:    SQLSelect = lngSubjectID.ToString & "C6A5a"
+            strPictureCode = lngSubjectID.ToString & "C6A5a"
         Else
             'Use Part B as a literal, faster to process
-103:    SQLSelect = lngSubjectID.ToString & "C6A5b"
+            strPictureCode = lngSubjectID.ToString & "C6A5b"
         End If
 
         'Use the Database Sub-Routine to resolve the Key to the Picture Path
         'and Picture Name
-107:    PicReference = Get_PictureName(SQLSelect)
+        strPicturePath = Get_PictureName(strPictureCode)
 
         'Check if the Routine above returned a nullstring, if it did, return to End Sub
-109:    If PicReference = Nothing Then Exit Sub
+        If strPicturePath = Nothing Then Exit Sub
 
-111:    clsTeam.PicTitle = "Catagory 06 Answer 05"
+        clsTeam.PicTitle = "Catagory 06 Answer 05"
 
-113:    'Update the GLOBAL VARIABLES that the PICTURE DIALOGUE Form uses to update its display.
-114:    clsTeam.PicPath = PicReference
+        'Update the GLOBAL VARIABLES that the PICTURE DIALOGUE Form uses to update its display.
+        clsTeam.PicPath = strPicturePath
 
-116:    Viewer = New ViewPicture
-117:    Viewer.Show()
+        Viewer = New ViewPicture
+        Viewer.Show()
 
     End Sub
 
