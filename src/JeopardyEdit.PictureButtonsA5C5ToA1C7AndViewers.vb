@@ -13,8 +13,8 @@ Partial Public Class JeopardyEdit
     ''' </summary>
     Private Sub cmdPicA5C5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA5C5.Click
         ' Any runtime error, whether from Load_Picture or from reading the icon file, resumes at
-        ' L0 and the handler just exits. No message reaches the user.
-        On Error GoTo L1
+        ' ExitHere and the handler just exits. No message reaches the user.
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -44,11 +44,11 @@ Partial Public Class JeopardyEdit
             cmdPicA5C5.Image = Nothing
             cmdPicA5C5.Image = Image.FromFile(strPicFile)
         End If
-' L0 is the single exit for both the normal path and the error path.
-L0:
+' ExitHere is the single exit for both the normal path and the error path.
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
@@ -56,7 +56,7 @@ L1:
     ''' question cell. The name is the subject ID followed by "C6Q1a" or "C6Q1b".
     ''' </summary>
     Private Sub cmdPicQ1C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicQ1C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -80,17 +80,17 @@ L1:
             cmdPicQ1C6.Image = Nothing
             cmdPicQ1C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 answer 1 as an answer cell, using the name suffix "C6A1a" or "C6A1b".
     ''' </summary>
     Private Sub cmdPicA1C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA1C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -114,17 +114,17 @@ L1:
             cmdPicA1C6.Image = Nothing
             cmdPicA1C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 question 2 as a question cell, using the name suffix "C6Q2a" or "C6Q2b".
     ''' </summary>
     Private Sub cmdPicQ2C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicQ2C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -148,17 +148,17 @@ L1:
             cmdPicQ2C6.Image = Nothing
             cmdPicQ2C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 answer 2 as an answer cell, using the name suffix "C6A2a" or "C6A2b".
     ''' </summary>
     Private Sub cmdPicA2C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA2C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -182,17 +182,17 @@ L1:
             cmdPicA2C6.Image = Nothing
             cmdPicA2C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 question 3 as a question cell, using the name suffix "C6Q3a" or "C6Q3b".
     ''' </summary>
     Private Sub cmdPicQ3C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicQ3C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -216,17 +216,17 @@ L1:
             cmdPicQ3C6.Image = Nothing
             cmdPicQ3C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 answer 3 as an answer cell, using the name suffix "C6A3a" or "C6A3b".
     ''' </summary>
     Private Sub cmdPicA3C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA3C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -250,17 +250,17 @@ L1:
             cmdPicA3C6.Image = Nothing
             cmdPicA3C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 question 4 as a question cell, using the name suffix "C6Q4a" or "C6Q4b".
     ''' </summary>
     Private Sub cmdPicQ4C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicQ4C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -284,17 +284,17 @@ L1:
             cmdPicQ4C6.Image = Nothing
             cmdPicQ4C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 answer 4 as an answer cell, using the name suffix "C6A4a" or "C6A4b".
     ''' </summary>
     Private Sub cmdPicA4C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA4C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -318,17 +318,17 @@ L1:
             cmdPicA4C6.Image = Nothing
             cmdPicA4C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 question 5 as a question cell, using the name suffix "C6Q5a" or "C6Q5b".
     ''' </summary>
     Private Sub cmdPicQ5C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicQ5C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -352,17 +352,17 @@ L1:
             cmdPicQ5C6.Image = Nothing
             cmdPicQ5C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 6 answer 5 as an answer cell, using the name suffix "C6A5a" or "C6A5b".
     ''' </summary>
     Private Sub cmdPicA5C6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA5C6.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -386,17 +386,17 @@ L1:
             cmdPicA5C6.Image = Nothing
             cmdPicA5C6.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 7 question 1 as a question cell, using the name suffix "C7Q1a" or "C7Q1b".
     ''' </summary>
     Private Sub cmdPicQ1C7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicQ1C7.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -420,17 +420,17 @@ L1:
             cmdPicQ1C7.Image = Nothing
             cmdPicQ1C7.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
     ''' Toggles category 7 answer 1 as an answer cell, using the name suffix "C7A1a" or "C7A1b".
     ''' </summary>
     Private Sub cmdPicA1C7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPicA1C7.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolAssign, bolLoad As Boolean
         Dim strPicName, strPicFile As String
         'check if assigned
@@ -454,10 +454,10 @@ L1:
             cmdPicA1C7.Image = Nothing
             cmdPicA1C7.Image = Image.FromFile(strPicFile)
         End If
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Sub
 
     ''' <summary>
@@ -466,9 +466,9 @@ L1:
     ''' returned.
     ''' </summary>
     Private Function Get_PictureName(ByVal strOlePic As String) As String
-        ' Any error jumps to L1 and resumes at L0. The function's return value is then still
+        ' Any error jumps to ErrHnd and resumes at ExitHere. The function's return value is then still
         ' Nothing, so callers see a failure the same way as a missing file.
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim strPathFile As String
         ' Pic_Path() is joined with no separator, so its result must already end in one. For the
         ' name "12C1Q1a" the first path tried is Pic_Path() followed by "12C1Q1a.bmp".
@@ -492,10 +492,10 @@ L1:
         ' This line is reached only when no extension matched.
         Get_PictureName = Nothing
         Exit Function
-L0:
+ExitHere:
         Exit Function
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
     End Function
 
     ''' <summary>

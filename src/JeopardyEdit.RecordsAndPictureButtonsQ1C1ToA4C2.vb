@@ -5,7 +5,7 @@ Partial Public Class JeopardyEdit
 	Inherits System.Windows.Forms.Form
 	
     Private Sub New_Record()
-        On Error GoTo L1
+        On Error GoTo ErrHnd
 
         ' The current record is saved before the fields are cleared; bolSaved is then reset so the
         ' new, still empty record counts as unsaved.
@@ -21,7 +21,7 @@ Partial Public Class JeopardyEdit
         txtSubjGroup.Visible = True
         txtSubjGroup.Focus()
 
-        ' Any error from here on jumps to L1 and ends the sub, leaving the subject ID and group
+        ' Any error from here on jumps to ErrHnd and ends the sub, leaving the subject ID and group
         ' not cleared. After a delete the old rstData is already closed.
         rstData = New ADODB.Recordset
         rstData.CursorLocation = ADODB.CursorLocationEnum.adUseClient
@@ -43,14 +43,14 @@ Partial Public Class JeopardyEdit
         lngSubjectID = 0
         strSubjGroup = vbNullString
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
     Private Sub Reset_Fields()
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim tstrVal As String
         For Each Tab As TabPage In tabJeopardy.TabPages
             For Each ctl As Control In Tab.Controls
@@ -113,14 +113,14 @@ L1:
             Next
         Next
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
     Private Sub chkTwoPart_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkTwoPart.CheckedChanged
-        On Error GoTo L1
+        On Error GoTo ErrHnd
 
         ' bolChkDisable suppresses exactly one write to rstSubject, for a change made by code
         ' rather than the user; it is cleared here so the next change is written.
@@ -136,10 +136,10 @@ L1:
         ' Runs in both branches, so the part controls always match the checkbox.
         Check_TwoPart(chkTwoPart.Checked)
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
     Private Sub Check_TwoPart(ByVal bolSet As Boolean)
@@ -160,7 +160,7 @@ L1:
 
 
     Private Sub cmdViewPart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdViewPart.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolLoad As Boolean
         Dim strIcon As String
         Dim strTitle, strQ01, strA01 As String
@@ -232,10 +232,10 @@ L1:
             cmdPicA1C7.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
@@ -304,7 +304,7 @@ L1:
     End Sub
 
     Private Sub cmdPicQ1C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ1C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -336,16 +336,16 @@ L1:
             cmdPicQ1C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA1C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA1C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -370,16 +370,16 @@ L1:
             cmdPicA1C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ2C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ2C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -403,16 +403,16 @@ L1:
             cmdPicQ2C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA2C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA2C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -435,16 +435,16 @@ L1:
             cmdPicA2C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ3C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ3C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -467,16 +467,16 @@ L1:
             cmdPicQ3C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA3C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA3C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -499,16 +499,16 @@ L1:
             cmdPicA3C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ4C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ4C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -531,16 +531,16 @@ L1:
             cmdPicQ4C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA4C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA4C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -563,16 +563,16 @@ L1:
             cmdPicA4C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ5C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ5C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -595,16 +595,16 @@ L1:
             cmdPicQ5C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA5C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA5C1.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -627,16 +627,16 @@ L1:
             cmdPicA5C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ1C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ1C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -661,10 +661,10 @@ L1:
             cmdPicQ1C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
@@ -672,7 +672,7 @@ L1:
     Private Sub cmdPicA1C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA1C2.Click
         ' Answer pictures of category 2 use "C2A" names, e.g. subject 12, answer 1, part two gives
         ' "12C2A1b".
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -695,16 +695,16 @@ L1:
             cmdPicA1C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ2C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ2C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -727,16 +727,16 @@ L1:
             cmdPicQ2C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA2C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA2C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -759,16 +759,16 @@ L1:
             cmdPicA2C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ3C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ3C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -791,16 +791,16 @@ L1:
             cmdPicQ3C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA3C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA3C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -823,16 +823,16 @@ L1:
             cmdPicA3C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicQ4C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ4C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -855,16 +855,16 @@ L1:
             cmdPicQ4C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 
 
     Private Sub cmdPicA4C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA4C2.Click
-        On Error GoTo L1
+        On Error GoTo ErrHnd
         Dim bolStream, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
@@ -887,10 +887,10 @@ L1:
             cmdPicA4C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
         End If
 
-L0:
+ExitHere:
         Exit Sub
-L1:
-        Resume L0
+ErrHnd:
+        Resume ExitHere
 
     End Sub
 

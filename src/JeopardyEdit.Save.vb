@@ -11,10 +11,10 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
     ''' flags False nothing is touched and True is returned.
     ''' </summary>
     Private Function Save_Jeopardy(ByVal bolModSubj As Boolean, ByVal bolModData As Boolean) As Boolean
-        ' Every error from here on, including ADO errors inside the loop, jumps to L2 and returns
+        ' Every error from here on, including ADO errors inside the loop, jumps to ErrHnd and returns
         ' False with no message. Rows already passed to Update are not undone. A row that was
         ' started with AddNew or edited but not yet updated is left pending on the recordset.
-        On Error GoTo L2
+        On Error GoTo ErrHnd
         Dim ii As Integer
         Dim bolNewRow As Boolean
 
@@ -26,14 +26,14 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                 If Me.txtSubjGroup.Text = vbNullString Then
                     MessageBox.Show("You must have a valid Subject Title", "Error", MessageBoxButtons.OK)
                     Me.txtSubjGroup.Focus()
-                    ' Leaving through L2 also skips the board rows, even when bolModData is True.
-                    GoTo L2
+                    ' Leaving through ErrHnd also skips the board rows, even when bolModData is True.
+                    GoTo ErrHnd
                 End If
             Else
                 If Me.cboSubjGroup.Text = vbNullString Then
                     MessageBox.Show("You must have a valid Subject Title", "Error", MessageBoxButtons.OK)
                     Me.cboSubjGroup.Focus()
-                    GoTo L2
+                    GoTo ErrHnd
                 End If
             End If
             With Me.rstSubject
@@ -85,7 +85,7 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
                 For Each ctl As Control In tp.Controls
                     If ctl.Name.StartsWith("dec") AndAlso ctl.Text <> vbNullString AndAlso Not IsNumeric(ctl.Text) Then
                         MessageBox.Show("The point value " & ctl.Text & " is not a number", "Error", MessageBoxButtons.OK)
-                        GoTo L2
+                        GoTo ErrHnd
                     End If
                 Next
             Next
@@ -1020,12 +1020,12 @@ Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
         ' failed title check.
         Save_Jeopardy = True
         Exit Function
-L0:
+ExitHere:
         Exit Function
 ' Both a failed title check and any run-time error arrive here, and the caller gets False.
-L2:
+ErrHnd:
 
         Return False
-        Resume L0
+        Resume ExitHere
     End Function
 End Class
