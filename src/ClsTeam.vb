@@ -126,13 +126,13 @@ Public Class clsTeam
         End Set
     End Property
 
-    Private Shared m_AnsQle As String
+    Private Shared m_AnsOle As String
     Public Shared Property AnsOle() As String
         Get
-            Return m_AnsQle
+            Return m_AnsOle
         End Get
         Set(ByVal Value As String)
-            m_AnsQle = Value
+            m_AnsOle = Value
         End Set
     End Property
 

@@ -183,7 +183,7 @@ Err_Handler:
         ' Index 0 is unused, so slots 1 to 11 line up with the eleven match columns.
         Dim colDG(11) As DataGridTextBoxColumn
 
-        Dim bolBool As DataGridBoolColumn
+        Dim colBool As DataGridBoolColumn
 
         Dim intLast As Integer
 
@@ -254,7 +254,7 @@ Err_Handler:
 
             colGrid.MappingName = member
 
-            bolBool = New DataGridBoolColumn
+            colBool = New DataGridBoolColumn
 
             colDG(1).MappingName = "dtmDate"
             colDG(1).HeaderText = "Date"
@@ -272,9 +272,9 @@ Err_Handler:
             Next
 
             ' bolWon shows as a check box rather than text.
-            colGrid.GridColumnStyles.Add(bolBool)
-            bolBool.MappingName = "bolWon"
-            bolBool.HeaderText = "Won"
+            colGrid.GridColumnStyles.Add(colBool)
+            colBool.MappingName = "bolWon"
+            colBool.HeaderText = "Won"
         End If
 
 

@@ -14,7 +14,7 @@ Partial Public Class Jeopardy
         ' or answer.
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         ' The lock is read fresh on every click. While it is set, clicking a tile does nothing at
@@ -28,13 +28,13 @@ Partial Public Class Jeopardy
             ' an error and the click does nothing.
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
                     ' With Option Strict Off, the last character of txtCatID is converted to a
                     ' number and compared with the column digit. For example, an ID ending in "2"
                     ' matches here. A non-numeric last character raises an error, and an empty ID
                     ' makes Substring fail.
-                    If subSort.Substring(subSort.Length - 1) = 2 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 2 Then
                         If rst.Fields("bytSubSort").Value = 3 Then
                             strCatagory = rst.Fields("txtCatagory").Value
                             strQuestion = rst.Fields("memQuestion").Value
@@ -113,7 +113,7 @@ ErrHandler:
     Private Sub cmdCat2Val4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCat2Val4.Click
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         bolLock = clsTeam.JeopOptLocked
@@ -123,9 +123,9 @@ ErrHandler:
             ' previous match.
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
-                    If subSort.Substring(subSort.Length - 1) = 2 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 2 Then
                         ' Slot 4 within the category, matched on bytSubSort.
                         If rst.Fields("bytSubSort").Value = 4 Then
                             strCatagory = rst.Fields("txtCatagory").Value
@@ -187,7 +187,7 @@ ErrHandler:
     Private Sub cmdCat2Val5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCat2Val5.Click
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         bolLock = clsTeam.JeopOptLocked
@@ -197,9 +197,9 @@ ErrHandler:
             ' previous match.
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
-                    If subSort.Substring(subSort.Length - 1) = 2 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 2 Then
                         ' Slot 5 within the category, matched on bytSubSort.
                         If rst.Fields("bytSubSort").Value = 5 Then
                             strCatagory = rst.Fields("txtCatagory").Value
@@ -262,7 +262,7 @@ ErrHandler:
     Private Sub cmdCat3Val1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCat3Val1.Click
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         bolLock = clsTeam.JeopOptLocked
@@ -272,10 +272,10 @@ ErrHandler:
             ' previous match.
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
                     ' The column digit is 3 here. A txtCatID ending in "3" matches.
-                    If subSort.Substring(subSort.Length - 1) = 3 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 3 Then
                         If rst.Fields("bytSubSort").Value = 1 Then
                             strCatagory = rst.Fields("txtCatagory").Value
                             strQuestion = rst.Fields("memQuestion").Value
@@ -336,7 +336,7 @@ ErrHandler:
     Private Sub cmdCat3Val2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCat3Val2.Click
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         bolLock = clsTeam.JeopOptLocked
@@ -344,9 +344,9 @@ ErrHandler:
         If bolLock = False Then
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
-                    If subSort.Substring(subSort.Length - 1) = 3 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 3 Then
                         ' Slot 2 within column 3.
                         If rst.Fields("bytSubSort").Value = 2 Then
                             strCatagory = rst.Fields("txtCatagory").Value
@@ -406,7 +406,7 @@ ErrHandler:
     Private Sub cmdCat3Val3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCat3Val3.Click
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         bolLock = clsTeam.JeopOptLocked
@@ -414,9 +414,9 @@ ErrHandler:
         If bolLock = False Then
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
-                    If subSort.Substring(subSort.Length - 1) = 3 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 3 Then
                         ' Slot 3 within column 3.
                         If rst.Fields("bytSubSort").Value = 3 Then
                             strCatagory = rst.Fields("txtCatagory").Value
@@ -476,7 +476,7 @@ ErrHandler:
     Private Sub cmdCat3Val4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCat3Val4.Click
         On Error GoTo ErrHandler
         Dim bolFound As Boolean
-        Dim subSort As String
+        Dim strCatID As String
         bolFound = False
 
         bolLock = clsTeam.JeopOptLocked
@@ -484,9 +484,9 @@ ErrHandler:
         If bolLock = False Then
             rst.MoveFirst()
             Do While Not rst.EOF
-                subSort = rst.Fields("txtCatID").Value
+                strCatID = rst.Fields("txtCatID").Value
                 If rst.Fields("txtTwoPartId").Value = strPhase Then
-                    If subSort.Substring(subSort.Length - 1) = 3 Then
+                    If strCatID.Substring(strCatID.Length - 1) = 3 Then
                         ' Slot 4 within column 3.
                         If rst.Fields("bytSubSort").Value = 4 Then
                             strCatagory = rst.Fields("txtCatagory").Value

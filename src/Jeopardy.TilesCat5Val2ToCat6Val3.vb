@@ -20,7 +20,7 @@ Partial Public Class Jeopardy
 
         Dim frmP As JeopardyDouble
         Dim frmQ As JeopardyQuest
-        Dim txtCAtIDval As String
+        Dim txtCatIDval As String
 
         With rst
             ' rst is shared by every tile handler, and each one leaves the cursor on its match or
@@ -30,14 +30,14 @@ Partial Public Class Jeopardy
             Do Until .EOF
                 'this determines if the appropriate fields are filled
 
-                txtCAtIDval = .Fields("txtCatID").Value
+                txtCatIDval = .Fields("txtCatID").Value
                 If .Fields("txtTwoPartId").Value = strPhase Then                                    'only looks at rows of the current phase
                     ' The last character is compared with the number 5, so VB converts it to a
                     ' number first. For a 4-character ID such as "C005", Substring(3) gives "5",
                     ' which matches. Only one character is read, so an ID ending in 15 also counts
                     ' as category 5. A letter in that place raises a conversion error, and the
                     ' handler ends the click with nothing shown.
-                    If txtCAtIDval.Substring(txtCAtIDval.Length - 1) = 5 Then                       'evaluates to true if last char is this
+                    If txtCatIDval.Substring(txtCatIDval.Length - 1) = 5 Then                       'evaluates to true if last char is this
                         ' bytSubSort picks the row within the category, and the Val number in the
                         ' button name matches it. For example, cmdCat5Val2 looks for category 5
                         ' with bytSubSort 2.

@@ -224,12 +224,12 @@ Err_Handler:
 
         Dim bolTie As Boolean = False
         Dim intCount As Integer
-        Dim intWinners(4) As Decimal
+        Dim curWinners(4) As Decimal
         Dim curWinnings(4) As Decimal
 
         For intCount = 0 To 4
             clsTeam.TeamWinners(intCount) = 0
-            intWinners(intCount) = 0
+            curWinners(intCount) = 0
             curWinnings(intCount) = clsTeam.TeamScore(intCount)
         Next
 
@@ -320,9 +320,9 @@ Err_Handler:
         'Lastly, set any winners and their winnings.
         For intCount = 1 To 4
 
-            intWinners(intCount) = clsTeam.TeamWinners(intCount)
+            curWinners(intCount) = clsTeam.TeamWinners(intCount)
 
-            If intWinners(intCount) <= 0 Then Continue For
+            If curWinners(intCount) <= 0 Then Continue For
 
             Select Case intCount
                 Case 1

@@ -39,7 +39,7 @@ Public Class JeopardyDouble
         'control object.  The user is shown the name of the active Player, and can change it
         'using the TeamSelect control.
 
-        Dim MenuOption As Byte
+        Dim bytTeamCount As Byte
 
         ' Any runtime error skips the rest of the setup, but the form still shows.
         On Error GoTo Double_ERROR
@@ -49,11 +49,11 @@ Public Class JeopardyDouble
         bolChecked = False
 
         'Check how many teams are currently active with the Game
-        MenuOption = clsTeam.TeamCount
+        bytTeamCount = clsTeam.TeamCount
 
         ' Only team counts of 2, 3 or 4 fill in names. Any other count leaves the names empty and
         ' keeps optTeam03 and optTeam04 hidden.
-        Select Case MenuOption
+        Select Case bytTeamCount
 
             Case 2 '2 Teams
 

@@ -75,7 +75,7 @@ Module modUtilities
 
         ' tblTEMP holds one subject at a time, so every row is deleted before loading. Another
         ' subject's rows would otherwise show up on the sheet.
-        Const strNormalQuestCmd = "DELETE tblTEMP.* FROM tblTEMP "
+        Const strDeleteTempCmd = "DELETE tblTEMP.* FROM tblTEMP "
         Dim bTwoPart, bErrInForm As Boolean
         Dim lPartCount As Integer
         Dim strCS, strTemp, strSQLSelect As String
@@ -88,7 +88,7 @@ Module modUtilities
         Dim strNumber As String
 
         'Delete contents of holding table
-        strTemp = strNormalQuestCmd
+        strTemp = strDeleteTempCmd
         bErrInForm = False
         bTwoPart = False
         'Run the maintenance query to delete the contents of the TEMP Table
