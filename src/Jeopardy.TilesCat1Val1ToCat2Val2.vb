@@ -41,7 +41,7 @@ Partial Public Class Jeopardy
                         ' non-digit last character makes the comparison raise an error, and an
                         ' empty txtCatID makes Substring raise one. Either error sends the click
                         ' to PROC_ERR with the tile still active.
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 1 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 1 Then
                             ' bytSubSort picks the value slot within the category. This handler
                             ' wants slot 1, which matches the tile's Val1 name.
                             If .Fields!bytSubSort.Value = 1 Then
@@ -138,7 +138,7 @@ PROC_ERR:
                 Do Until .EOF
                     strCatID = .Fields!txtCatID.Value
                     If .Fields!txtTwoPartId.Value = strPhase Then
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 1 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 1 Then
                             If .Fields!bytSubSort.Value = 2 Then
                                 strCatagory = .Fields!txtCatagory.Value
                                 strQuestion = .Fields!memQuestion.Value
@@ -214,7 +214,7 @@ PROC_ERR:
                     strCatID = .Fields!txtCatID.Value
 
                     If .Fields!txtTwoPartId.Value = strPhase Then
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 1 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 1 Then
                             If .Fields!bytSubSort.Value = 3 Then
                                 strCatagory = .Fields!txtCatagory.Value
                                 strQuestion = .Fields!memQuestion.Value
@@ -289,7 +289,7 @@ PROC_ERR:
                     strCatID = .Fields!txtCatID.Value
 
                     If .Fields!txtTwoPartId.Value = strPhase Then
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 1 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 1 Then
                             If .Fields!bytSubSort.Value = 4 Then
                                 strCatagory = .Fields!txtCatagory.Value
                                 strQuestion = .Fields!memQuestion.Value
@@ -364,7 +364,7 @@ PROC_ERR:
                 Do Until .EOF
                     strCatID = .Fields!txtCatID.Value
                     If .Fields!txtTwoPartId.Value = strPhase Then
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 1 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 1 Then
                             If .Fields!bytSubSort.Value = 5 Then
                                 strCatagory = .Fields!txtCatagory.Value
                                 strQuestion = .Fields!memQuestion.Value
@@ -439,7 +439,7 @@ PROC_ERR:
                     If .Fields!txtTwoPartId.Value = strPhase Then
                         ' The category digit here is 2. The same last-character rule applies, so
                         ' "C12" would also match.
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 2 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 2 Then
                             If .Fields!bytSubSort.Value = 1 Then
                                 strCatagory = .Fields!txtCatagory.Value
                                 strQuestion = .Fields!memQuestion.Value
@@ -513,7 +513,7 @@ PROC_ERR:
                 Do Until .EOF
                     strCatID = .Fields!txtCatID.Value
                     If .Fields!txtTwoPartId.Value = strPhase Then
-                        If CStr(strCatID.Substring(strCatID.Length - 1)) = 2 Then
+                        If strCatID.Substring(strCatID.Length - 1) = 2 Then
                             If .Fields!bytSubSort.Value = 2 Then
                                 strCatagory = .Fields!txtCatagory.Value
                                 strQuestion = .Fields!memQuestion.Value

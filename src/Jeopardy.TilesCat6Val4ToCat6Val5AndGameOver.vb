@@ -41,7 +41,7 @@ Partial Public Class Jeopardy
                     ' Only the last character of txtCatID is used as the category, so an ID ending
                     ' in "6" is category 6 and only digits 0 to 9 can be told apart. A non-digit
                     ' raises, and the click does nothing.
-                    intCat = CStr(strID.Substring(strID.Length - 1))
+                    intCat = strID.Substring(strID.Length - 1)
                     If intCat = 6 Then
                         If .Fields("bytSubSort").Value = 4 Then
 
@@ -142,7 +142,7 @@ Err_Handler:
             Do Until .EOF = True
                 strID = .Fields("txtCatID").Value
                 If .Fields("txtTwoPartId").Value = strPhase Then
-                    intCat = CStr(strID.Substring(strID.Length - 1))
+                    intCat = strID.Substring(strID.Length - 1)
                     If intCat = 6 Then
                         If .Fields("bytSubSort").Value = 5 Then
 

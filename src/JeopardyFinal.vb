@@ -30,12 +30,12 @@ Public Class JeopardyFinal
 		' example, with 3 teams and one at 0, only two more marks are needed before Game_Over
 		' runs.
 		intComplete = 0
-		strCatagory = CStr(clsTeam.Catagory)
+		strCatagory = clsTeam.Catagory
 		
-		strQuestion = CStr(clsTeam.Question)
-		strAnswer = CStr(clsTeam.Answer)
-		strQuestPic = CStr(clsTeam.QuestOle)
-		strAnsPic = CStr(clsTeam.AnsOle)
+		strQuestion = clsTeam.Question
+		strAnswer = clsTeam.Answer
+		strQuestPic = clsTeam.QuestOle
+		strAnsPic = clsTeam.AnsOle
 		intCount = clsTeam.TeamCount
 		
 		lblQuestion.Size = New System.Drawing.Size(587, 169)
@@ -63,7 +63,7 @@ Public Class JeopardyFinal
 					cmdCorrect01.Visible = False
 					cmdWrong01.Visible = False
 				End If
-				cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & curTeam01.ToString
+				cmdTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & " $" & curTeam01.ToString
 				
 				cmdTeam02.Location = New System.Drawing.Point(300, 34)
 				lblWage02.Location = New System.Drawing.Point(300, 10)
@@ -77,7 +77,7 @@ Public Class JeopardyFinal
 					cmdCorrect02.Visible = False
 					cmdWrong02.Visible = False
 				End If
-				cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & curTeam02.ToString
+				cmdTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & " $" & curTeam02.ToString
 			Case 3
 				cmdTeam03.Visible = True
 				lblWage03.Visible = True
@@ -95,7 +95,7 @@ Public Class JeopardyFinal
 					cmdCorrect01.Visible = False
 					cmdWrong01.Visible = False
 				End If
-				cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & curTeam01.ToString
+				cmdTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & " $" & curTeam01.ToString
 				
 				lblWage02.Location = New System.Drawing.Point(225, 10)
 				cmdTeam02.Location = New System.Drawing.Point(225, 34)
@@ -109,7 +109,7 @@ Public Class JeopardyFinal
 					cmdCorrect02.Visible = False
 					cmdWrong02.Visible = False
 				End If
-				cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & curTeam02.ToString
+				cmdTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & " $" & curTeam02.ToString
 				
 				lblWage03.Location = New System.Drawing.Point(375, 10)
 				cmdTeam03.Location = New System.Drawing.Point(375, 34)
@@ -123,7 +123,7 @@ Public Class JeopardyFinal
 					cmdCorrect03.Visible = False
 					cmdWrong03.Visible = False
 				End If
-				cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & curTeam03.ToString
+				cmdTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & " $" & curTeam03.ToString
 			Case 4
 				cmdTeam03.Visible = True
 				lblWage03.Visible = True
@@ -138,7 +138,7 @@ Public Class JeopardyFinal
 					cmdCorrect01.Visible = False
 					cmdWrong01.Visible = False
 				End If
-				cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & curTeam01.ToString
+				cmdTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & " $" & curTeam01.ToString
 				
 				curTeam02 = clsTeam.TeamScore(2, True)
 				If curTeam02 <= 0 Then
@@ -147,7 +147,7 @@ Public Class JeopardyFinal
 					cmdCorrect02.Visible = False
 					cmdWrong02.Visible = False
 				End If
-				cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & curTeam02.ToString
+				cmdTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & " $" & curTeam02.ToString
 				
 				curTeam03 = clsTeam.TeamScore(3, True)
 				If curTeam03 <= 0 Then
@@ -156,7 +156,7 @@ Public Class JeopardyFinal
 					cmdCorrect03.Visible = False
 					cmdWrong03.Visible = False
 				End If
-				cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & curTeam03.ToString
+				cmdTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & " $" & curTeam03.ToString
 				
 				curTeam04 = clsTeam.TeamScore(4, True)
 				If curTeam04 <= 0 Then
@@ -165,7 +165,7 @@ Public Class JeopardyFinal
 					cmdCorrect04.Visible = False
 					cmdWrong04.Visible = False
 				End If
-				cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & curTeam04.ToString
+				cmdTeam04.Text = clsTeam.TeamMember(4) & vbNewLine & " $" & curTeam04.ToString
 		End Select
 		
 		' Team buttons only display names and scores. Return stays disabled until Game_Over
@@ -297,13 +297,13 @@ ViewErr:
 		' The second argument is True in the Correct handlers and False in the Wrong handlers, and
 		' the wager is passed as the value.
 		clsTeam.TeamScore(1, True) = curWage01
-		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1))
+		cmdTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1))
 		intComplete = intComplete + 1
 		' Game_Over runs on the mark that brings the count up to the number of teams. The
 		' main-board label is then updated from the stored score.
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect01.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1, True))
+		JeopardyOptions.frmJeopardy.lblTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	Private Sub cmdCorrect02_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCorrect02.Click
@@ -311,11 +311,11 @@ ViewErr:
 		cmdWrong02.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(2, True) = curWage02
-		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2))
+		cmdTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect02.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(2, True))
+		JeopardyOptions.frmJeopardy.lblTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & "$" & CStr(clsTeam.TeamScore(2, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	
@@ -324,11 +324,11 @@ ViewErr:
 		cmdWrong03.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(3, True) = curWage03
-		cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3))
+		cmdTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect03.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(3, True))
+		JeopardyOptions.frmJeopardy.lblTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & "$" & CStr(clsTeam.TeamScore(3, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	Private Sub cmdCorrect04_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCorrect04.Click
@@ -336,11 +336,11 @@ ViewErr:
 		cmdWrong04.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(4, True) = curWage04
-		cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4))
+		cmdTeam04.Text = clsTeam.TeamMember(4) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdCorrect04.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(4, True))
+		JeopardyOptions.frmJeopardy.lblTeam04.Text = clsTeam.TeamMember(4) & vbNewLine & "$" & CStr(clsTeam.TeamScore(4, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	Private Sub cmdWrong01_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWrong01.Click
@@ -348,11 +348,11 @@ ViewErr:
 		cmdCorrect01.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(1, False) = curWage01
-		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(1))
+		cmdTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & " $" & CStr(clsTeam.TeamScore(1))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong01.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1, True))
+		JeopardyOptions.frmJeopardy.lblTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & "$" & CStr(clsTeam.TeamScore(1, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	Private Sub cmdWrong02_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWrong02.Click
@@ -360,11 +360,11 @@ ViewErr:
 		cmdCorrect02.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(2, False) = curWage02
-		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2))
+		cmdTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong02.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(2, True))
+		JeopardyOptions.frmJeopardy.lblTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & "$" & CStr(clsTeam.TeamScore(2, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	Private Sub cmdWrong03_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWrong03.Click
@@ -372,11 +372,11 @@ ViewErr:
 		cmdCorrect03.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(3, False) = curWage03
-		cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3))
+		cmdTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong03.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(3, True))
+		JeopardyOptions.frmJeopardy.lblTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & "$" & CStr(clsTeam.TeamScore(3, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	Private Sub cmdWrong04_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWrong04.Click
@@ -384,11 +384,11 @@ ViewErr:
 		cmdCorrect04.Visible = False
 		Display_Answer()
 		clsTeam.TeamScore(4, False) = curWage04
-		cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4))
+		cmdTeam04.Text = clsTeam.TeamMember(4) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4))
 		intComplete = intComplete + 1
 		If intComplete = intCount Then Game_Over()
 		cmdWrong04.Enabled = False
-		JeopardyOptions.frmJeopardy.lblTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & "$" & CStr(clsTeam.TeamScore(4, True))
+		JeopardyOptions.frmJeopardy.lblTeam04.Text = clsTeam.TeamMember(4) & vbNewLine & "$" & CStr(clsTeam.TeamScore(4, True))
 		JeopardyOptions.frmJeopardy.Refresh()
 	End Sub
 	''' <summary>
@@ -536,13 +536,13 @@ ViewErr:
 			End If
 		Next 
 		
-		cmdTeam01.Text = CStr(clsTeam.TeamMember(1)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(1, False))
-		cmdTeam02.Text = CStr(clsTeam.TeamMember(2)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2, False))
+		cmdTeam01.Text = clsTeam.TeamMember(1) & vbNewLine & " $" & CStr(clsTeam.TeamScore(1, False))
+		cmdTeam02.Text = clsTeam.TeamMember(2) & vbNewLine & " $" & CStr(clsTeam.TeamScore(2, False))
 		If intCount = 3 Then
-			cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3, False))
+			cmdTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3, False))
 		Else
-			cmdTeam03.Text = CStr(clsTeam.TeamMember(3)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3, False))
-			cmdTeam04.Text = CStr(clsTeam.TeamMember(4)) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4, False))
+			cmdTeam03.Text = clsTeam.TeamMember(3) & vbNewLine & " $" & CStr(clsTeam.TeamScore(3, False))
+			cmdTeam04.Text = clsTeam.TeamMember(4) & vbNewLine & " $" & CStr(clsTeam.TeamScore(4, False))
 		End If
 		Me.Refresh()
 		Select Case intWinner

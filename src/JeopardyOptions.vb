@@ -429,7 +429,7 @@ ErrorHandler:
                     Me.txtTeam04.Focus()
                 End If
         End Select
-        bytFocus += CByte(1)
+        bytFocus += 1
     End Sub
 
     ''' <summary>
