@@ -127,9 +127,8 @@ Partial Public Class Jeopardy
         strPhase = "a"
         ' strPhase is set before the board loads; Jeopardy_Activated reads it to choose between
         ' round two and the final.
-        Dim bolDone As Boolean = Load_Data()
         ' True means round one had fewer than 30 rows, so the buttons keep their designer text.
-        If bolDone Then Exit Sub
+        If Load_Data() Then Exit Sub
         '
 Leave:
         Exit Sub
@@ -287,14 +286,13 @@ ErrorHandler:
             ' The lock setting is read again from clsTeam each time the toggle is handled.
             bolLock = clsTeam.JeopOptLocked
             bolToggle = False
-            Dim bolOver As Boolean = clsTeam.GameOver
             ' 30 is every button on a six-by-five board. Until then, activation changes nothing
             ' else.
             If intQuestCount = 30 Then
                 ' In the first round the board moves on to round two unless the game was ended.
                 ' Any other phase goes to the final question.
                 If strPhase = "a" Then
-                    If Not bolOver Then
+                    If Not clsTeam.GameOver Then
                         Re_Load(False)
                     Else
                         Game_Over()
@@ -405,10 +403,9 @@ ErrorHandler:
                 End If
             Else
                 'Will have to re-use the event procedure already created that loads the spreadsheet from the data...
-                Dim bolDone As Boolean = Load_Data()
                 ' True means round two has fewer than 30 rows or failed to load, so the saved final
                 ' question is used in its place.
-                If bolDone Then
+                If Load_Data() Then
                     bolFinal_Jeop = Final_Jeopardy()
                     Exit Sub
                 End If

@@ -1,10 +1,6 @@
 Partial Public Class Jeopardy
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 #Region " Button Events "
     ''' <summary>
     ''' Finds the clue for category 3, slot 5 in the current round, publishes it to clsTeam and

@@ -1,12 +1,6 @@
 Partial Public Class Jeopardy
     Inherits System.Windows.Forms.Form
 
-
-#Region " Windows Form Designer generated code "
-
-
-#End Region
-
 #Region " Buttons Category Six "
 
     ''' <summary>

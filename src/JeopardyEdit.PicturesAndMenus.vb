@@ -58,10 +58,9 @@ Partial Public Class JeopardyEdit
             intRtnVal = openFD.ShowDialog()
 
             ' If user hits cancel
-            If intRtnVal <> 2 Then
+            If intRtnVal <> DialogResult.Cancel Then
                 'purpose: copy file from original location
                 Dim strOldPicLoc As String
-                ' Reached for any dialog result other than 2, which is DialogResult.Cancel.
                 strOldPicLoc = openFD.FileName
                 ' The extension is the last three characters of the chosen file, which fits the
                 ' three-letter filter entries. "C:\pics\dog.jpg" gives "jpg", and the copy is
@@ -152,9 +151,6 @@ Partial Public Class JeopardyEdit
             strCatPic = "oleA0" & strOlePic.Substring(strOlePic.IndexOf("C") + 3, 1) & "Cat0" & strOlePic.Substring(strOlePic.IndexOf("C") + 1, 1)
         End If
 
-        Dim bolDone As Boolean = False
-
-
         'purpose: get tabs
         With tabJeopardy
             For Each j In .TabPages
@@ -176,7 +172,6 @@ Partial Public Class JeopardyEdit
                         End If
                     End If
                 Next
-                If bolDone Then Exit For
             Next
         End With
 
@@ -404,7 +399,7 @@ ErrHnd:
         ' VARIABLES: tp (tab page)
         '            i (control) - class of the object having focus
 
-        With tabJeopardy()
+        With tabJeopardy
             For Each tp As TabPage In .TabPages
                 For Each i As Control In tp.Controls
                     If TypeOf (i) Is TextBox Then
@@ -427,7 +422,7 @@ ErrHnd:
         'VARIABLES: tp (tabpage)
         '           i (Control) - object having focus
 
-        With tabJeopardy()
+        With tabJeopardy
             For Each tp As TabPage In .TabPages
                 For Each i As Control In tp.Controls
                     If TypeOf (i) Is TextBox Then
@@ -461,7 +456,7 @@ ErrHnd:
 
         ' Clipboard content that is not text leaves every box unchanged.
         If obj.GetDataPresent(DataFormats.Text) = True Then
-            With tabJeopardy()
+            With tabJeopardy
                 For Each tp As TabPage In .TabPages
                     For Each i As Control In tp.Controls
                         If TypeOf (i) Is TextBox Then

@@ -9,8 +9,6 @@ Public Class JeopardyPrint
     Dim bolContinue As Boolean
     Dim bolExitMain As Boolean
 
-#Region " Windows Form Designer generated code "
-
     Private Sub JeopardyPrint_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strSubjectTitle As String
@@ -23,12 +21,12 @@ Public Class JeopardyPrint
 
         Dim strCNN As String = DataConnection()
         cnn = New ADODB.ConnectionClass
-        cnn.Open(strCNN, , , -1)
-        cnn.CursorLocation = CursorLocationEnum.adUseClient '3
+        cnn.Open(strCNN)
+        cnn.CursorLocation = CursorLocationEnum.adUseClient
 
         rst = New ADODB.RecordsetClass
-        rst.CursorLocation = CursorLocationEnum.adUseClient '3
-        rst.Open("SELECT lngAutoID, txtSubjectName, chkTwoPart FROM tblSubjectName ORDER BY txtSubjectName", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic) '2, 3
+        rst.CursorLocation = CursorLocationEnum.adUseClient
+        rst.Open("SELECT lngAutoID, txtSubjectName, chkTwoPart FROM tblSubjectName ORDER BY txtSubjectName", cnn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 
         With rst
             If .EOF And .BOF Then
@@ -70,8 +68,6 @@ Main_Load_err:
             frmMain.Show()
         End If
     End Sub
-
-#End Region
 
     Private Sub cboSubject_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSubject.SelectedIndexChanged, cboSubject.TextChanged
         Dim bolFound As Boolean

@@ -24,7 +24,7 @@ Namespace Global.ADODB
         Friend Db As SqliteConnection
         Public Property CursorLocation As CursorLocationEnum
 
-        Public Sub Open(ByVal ConnectionString As String, Optional ByVal UserID As String = "", Optional ByVal Password As String = "", Optional ByVal Options As Integer = -1)
+        Public Sub Open(ByVal ConnectionString As String)
             Db = Global.JeopardyTut.JetSql.Connect(ConnectionString)
         End Sub
 
