@@ -3,24 +3,6 @@ Imports ADODB
 Partial Public Class JeopardyEdit
     Inherits System.Windows.Forms.Form
 
-    ' Full Subject Group name or names
-    ' The Ole database connection
-    ' Subject Name Recordset
-    ' The directory path
-
-    ' Partname used in combining columns, rows and titles- two part Subject Group
-
-    ' Question ID
-    ' Answer ID
-    ' Current Subject Group ID
-    ' Switches to be set depending on being a two part program
-    ' Switch set when new Database record is being entered
-    '  instead of just updating a current one
-    ' Records a save action of a Subject record to the DB
-    ' Disable Alteration of Form when TRUE
-    ' Disable Checkbox for Two or One part when TRUE
-    ' Subject record changed
-
     Private Sub JeopardyEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Any failure below, such as opening the connection or the recordset, resumes at

@@ -89,38 +89,35 @@ Partial Public Class JeopardyEdit
 
 #End Region
 
-    ''' <summary>
-    ''' String fields start as Nothing, not as an empty string. The VB = operator treats Nothing as
-    ''' equal to "", but calling a member such as Length on the field throws until it is assigned.
-    ''' </summary>
+    ' Full Subject Group name or names
     Private strSubjGroup As String
-    ''' <summary>
-    ''' The connection and both recordsets are ADODB COM objects that are Nothing until assigned.
-    ''' Any code that reads fields or moves a recordset must run after they are set.
-    ''' </summary>
+    ' The Ole database connection
     Private cnn As ADODB.Connection
     Private rstData As ADODB.Recordset
+    ' Subject Name Recordset
     Private rstSubject As ADODB.Recordset
-    ''' <summary>
-    ''' Like strSubjGroup, these strings start as Nothing.
-    ''' </summary>
+    ' The directory path
     Private strFilePath As String
+    ' Partname used in combining columns, rows and titles- two part Subject Group
     Private strPartSelect As String
+    ' Question ID
     Private strQ7 As String
+    ' Answer ID
     Private strA7 As String
-    ''' <summary>
-    ''' Long here is the 64-bit .NET Int64. A value read from an ADODB field arrives as Object and
-    ''' has to be converted before it is stored here. The field is 0 until assigned.
-    ''' </summary>
+    ' Current Subject Group ID
     Private lngSubjectID As Long
-    ''' <summary>
-    ''' Every flag below starts as False, so code that reads one before anything sets it sees False.
-    ''' </summary>
+    ' Switches to be set depending on being a two part program
     Private bolTwoPart As Boolean
+    ' Switch set when new Database record is being entered
+    '  instead of just updating a current one
     Private bolNewRec As Boolean
+    ' Records a save action of a Subject record to the DB
     Private bolSaved As Boolean
     Private bolToggle As Boolean
+    ' Disable Alteration of Form when TRUE
     Private bolDisable As Boolean
+    ' Disable Checkbox for Two or One part when TRUE
     Private bolChkDisable As Boolean
+    ' Subject record changed
     Private bolRecChange As Boolean
 End Class
