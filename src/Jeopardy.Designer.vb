@@ -1,6 +1,4 @@
 Partial Class Jeopardy
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents cmdCat6Val4 As System.Windows.Forms.Button
     Friend WithEvents cmdCat6Val3 As System.Windows.Forms.Button
     Friend WithEvents cmdCat6Val2 As System.Windows.Forms.Button

@@ -2,8 +2,6 @@ Imports ADODB
 Imports AxShockwaveFlashObjects
 
 Partial Public Class Jeopardy
-    Inherits System.Windows.Forms.Form
-
     '
     Private Sub Jeopardy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Resets game state and scores, lays out the team buttons for the team count, then loads

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 Imports ADODB
 Partial Public Class Jeopardy
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Looks up the question for category 1, value slot 1 in the current round. It then opens the
     ''' matching screen and retires the tile. The other tile handlers differ only in the category

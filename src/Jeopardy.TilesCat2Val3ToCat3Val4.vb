@@ -2,7 +2,6 @@ Option Strict Off
 Option Explicit On
 Imports ADODB
 Partial Public Class Jeopardy
-	Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Plays the tile in category column 2, slot 3. Every tile handler below repeats this body and
     ''' differs only in the column digit, the bytSubSort value and the button it clears.

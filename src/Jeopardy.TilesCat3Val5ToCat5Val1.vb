@@ -1,6 +1,4 @@
 Partial Public Class Jeopardy
-    Inherits System.Windows.Forms.Form
-
 #Region " Button Events "
     ''' <summary>
     ''' Finds the clue for category 3, slot 5 in the current round, publishes it to clsTeam and

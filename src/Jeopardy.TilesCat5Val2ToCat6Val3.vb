@@ -3,8 +3,6 @@ Imports System.IO                                         'allow file manipulati
 
 Partial Public Class Jeopardy
 
-    Inherits System.Windows.Forms.Form
-
 
     Private Sub cmdCat5Val2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCat5Val2.Click
         'this will determine whether to bring up a question form or double jeopardy form

@@ -1,6 +1,4 @@
 Partial Public Class Jeopardy
-    Inherits System.Windows.Forms.Form
-
 #Region " Buttons Category Six "
 
     ''' <summary>

@@ -1,6 +1,4 @@
 Partial Public Class JeopardyEdit
-	Inherits System.Windows.Forms.Form
-
     Friend WithEvents oleA02Cat03 As System.Windows.Forms.PictureBox
     Friend WithEvents oleQ02Cat03 As System.Windows.Forms.PictureBox
     Friend WithEvents txtA02Cat03 As System.Windows.Forms.TextBox

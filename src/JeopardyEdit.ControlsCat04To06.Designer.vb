@@ -1,6 +1,4 @@
 Partial Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents dec04Cat04 As System.Windows.Forms.TextBox
     Friend WithEvents chkC4Dbl5 As System.Windows.Forms.CheckBox
     Friend WithEvents oleA05Cat04 As System.Windows.Forms.PictureBox

@@ -1,6 +1,4 @@
 Partial Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblA02Cat06 As System.Windows.Forms.Label
     Friend WithEvents lblQ02Cat06 As System.Windows.Forms.Label
     Friend WithEvents dec02Cat06 As System.Windows.Forms.TextBox

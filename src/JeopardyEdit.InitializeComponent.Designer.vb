@@ -8,7 +8,6 @@ Imports CrystalDecisions.Shared
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports ADODB
 Partial Public Class JeopardyEdit
-	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(JeopardyEdit))

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class JeopardyEdit
-	Inherits System.Windows.Forms.Form
-	
     ''' <summary>
     ''' Opens the viewer only when the control holds an image and a picture name is found for its
     ''' key. Both the title and the path are placed on clsTeam before Show, because that is where

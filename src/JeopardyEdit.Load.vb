@@ -1,8 +1,6 @@
 Imports ADODB
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     Private Sub JeopardyEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Any failure below, such as opening the connection or the recordset, resumes at

@@ -3,8 +3,6 @@ Option Explicit On
 
 Imports ADODB
 Partial Public Class JeopardyEdit
-	Inherits System.Windows.Forms.Form
-	
 	''' <summary>
 	''' Fills the editor for the current subject and part from tblCatagories, then sets the two-part
 	''' check box from rstSubject. Returns False on success and True when any step raises an error.

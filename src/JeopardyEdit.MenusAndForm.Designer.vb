@@ -1,6 +1,4 @@
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
 #Region " Windows Form Designer generated code "
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeMenusAndForm()

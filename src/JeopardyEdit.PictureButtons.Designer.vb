@@ -1,6 +1,4 @@
 Partial Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents cmdPicQ1C2 As System.Windows.Forms.Button
     Friend WithEvents cmdPicA5C3 As System.Windows.Forms.Button
     Friend WithEvents cmdPicQ5C3 As System.Windows.Forms.Button

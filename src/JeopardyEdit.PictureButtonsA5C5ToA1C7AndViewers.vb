@@ -5,8 +5,6 @@ Imports AxShockwaveFlashObjects
 
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Toggles the picture of category 5 answer 5 for the current part. It assigns a picture when
     ''' the cell is empty and removes it otherwise, swapping the button icon only on success.

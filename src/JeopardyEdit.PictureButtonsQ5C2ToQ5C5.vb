@@ -5,8 +5,6 @@ Imports ADODB
 Imports CrystalDecisions.CrystalReports.Engine
 
 Partial Public Class JeopardyEdit
-	Inherits System.Windows.Forms.Form
-	
 	
 	''' <summary>
 	''' Picture button for question 5 of category 2. It reads oleQ05Cat02, and subject 3 in part "b"

@@ -6,8 +6,6 @@ Imports ADODB
 #End Region
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
 #Region " Category 05 "
 
     ''' <summary>

@@ -2,8 +2,6 @@ Imports System.IO
 Imports ADODB
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
 #Region " Picture Methods "
 
     Private Function Load_Picture(ByVal strOlePic As String, _

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class JeopardyEdit
-	Inherits System.Windows.Forms.Form
-	
     Private Sub New_Record()
         On Error GoTo ErrHnd
 

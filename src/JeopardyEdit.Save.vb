@@ -2,7 +2,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.Shared
 
-Partial Public Class JeopardyEdit : Inherits System.Windows.Forms.Form
+Partial Public Class JeopardyEdit
 
     ''' <summary>
     ''' Writes the subject record, the 31 board rows of the current part, or both, depending on the

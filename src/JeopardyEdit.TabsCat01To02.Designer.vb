@@ -6,8 +6,6 @@ Imports CrystalDecisions.Shared
 Imports ADODB
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
 #Region " Windows Form Designer generated code "
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.

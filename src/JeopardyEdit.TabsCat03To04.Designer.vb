@@ -1,5 +1,4 @@
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeTabsCat03To04()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(JeopardyEdit))
         '

@@ -2,8 +2,6 @@ Imports ADODB
 Imports Microsoft.VisualBasic.DateAndTime
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeTabsCat04To05()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(JeopardyEdit))
         '

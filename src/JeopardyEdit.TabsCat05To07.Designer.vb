@@ -1,6 +1,4 @@
 Partial Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeTabsCat05To07()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(JeopardyEdit))

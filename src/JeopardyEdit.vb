@@ -5,8 +5,6 @@ Imports System.IO.Path
 Imports System.IO.File
 
 Partial Public Class JeopardyEdit
-    Inherits System.Windows.Forms.Form
-
 #Region " Windows Form Designer generated code "
 
     'Required by the Windows Form Designer
