@@ -39,8 +39,8 @@ Partial Public Class Jeopardy
                 lblTeam04.Visible = False
                 lblTeam01.Location = New Point(269, 649)
                 lblTeam02.Location = New Point(512, 649)
-                lblTeam01.Text = strTeam01 & vbNewLine & "$" & "0"
-                lblTeam02.Text = strTeam02 & vbNewLine & "$" & "0"
+                lblTeam01.Text = strTeam01 & vbNewLine & "$0"
+                lblTeam02.Text = strTeam02 & vbNewLine & "$0"
             Case 3
                 strTeam01 = clsTeam.TeamMember(1)
                 strTeam02 = clsTeam.TeamMember(2)
@@ -49,18 +49,18 @@ Partial Public Class Jeopardy
                 lblTeam01.Location = New Point(64, 649)
                 lblTeam02.Location = New Point(392, 649)
                 lblTeam03.Location = New Point(720, 649)
-                lblTeam01.Text = strTeam01 & vbNewLine & "$" & "0"
-                lblTeam02.Text = strTeam02 & vbNewLine & "$" & "0"
-                lblTeam03.Text = strTeam03 & vbNewLine & "$" & "0"
+                lblTeam01.Text = strTeam01 & vbNewLine & "$0"
+                lblTeam02.Text = strTeam02 & vbNewLine & "$0"
+                lblTeam03.Text = strTeam03 & vbNewLine & "$0"
             Case 4
                 strTeam01 = clsTeam.TeamMember(1)
                 strTeam02 = clsTeam.TeamMember(2)
                 strTeam03 = clsTeam.TeamMember(3)
                 strTeam04 = clsTeam.TeamMember(4)
-                lblTeam01.Text = strTeam01 & vbNewLine & "$" & "0"
-                lblTeam02.Text = strTeam02 & vbNewLine & "$" & "0"
-                lblTeam03.Text = strTeam03 & vbNewLine & "$" & "0"
-                lblTeam04.Text = strTeam04 & vbNewLine & "$" & "0"
+                lblTeam01.Text = strTeam01 & vbNewLine & "$0"
+                lblTeam02.Text = strTeam02 & vbNewLine & "$0"
+                lblTeam03.Text = strTeam03 & vbNewLine & "$0"
+                lblTeam04.Text = strTeam04 & vbNewLine & "$0"
         End Select
         '
         Dim connString As String

@@ -39,12 +39,6 @@ Partial Public Class Jeopardy
     Dim bolLock As Boolean
     Dim bolToggle As Boolean
 
-    ''' <summary>
-    ''' Chr(13) + Chr(10) is a carriage return followed by a line feed. Inside this class the bare
-    ''' name vbCrLf resolves to this constant before the Microsoft.VisualBasic one.
-    ''' </summary>
-    Public Const vbCrLf As String = Chr(13) + Chr(10)
-
 
 #Region " Windows Form Designer generated code "
 
