@@ -440,7 +440,7 @@ ErrorHandler:
         Dim bolDisableReturn As Boolean = Disable_Users(2, False)
 
         'identical to correct routine expect this only changes/adds to the team score array
-        '     after it veryfies that it is a wrong answer (dont click two buttons you big dumb retard)
+        '     after it veryfies that it is a wrong answer (don't click two buttons you fool)
         cmdCorrect02.Visible = False
         'subtract the score for this team... then make sure to display it on main form
         clsTeam.TeamScore(2, False) = curValue
@@ -566,7 +566,7 @@ ErrorHandler:
         Dim bolDisableReturn As Boolean = Disable_Users(4, False)
 
         'identical to correct routine expect this only changes/adds to the team score array
-        '     after it veryfies that it is a wrong answer (dont click two buttons you retarded fool)
+        '     after it veryfies that it is a wrong answer (don't click two buttons you fool)
         cmdCorrect04.Visible = False
         'subtract the score for this team... then make sure to display it on main form
         clsTeam.TeamScore(4, False) = curValue
