@@ -303,17 +303,17 @@ ErrHnd:
 
     Private Sub cmdPicQ1C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ1C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
-        ' No picture shown means this click attaches one (bolStream True), and the icon becomes
-        ' "Left"; an existing picture means it is removed (bolStream False), and the icon becomes
+        ' No picture shown means this click attaches one (bolAdd True), and the icon becomes
+        ' "Left"; an existing picture means it is removed (bolAdd False), and the icon becomes
         ' "Right".
         If oleQ01Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         ' Picture names are subject ID, category, Q or A with its number, then the part letter,
@@ -326,7 +326,7 @@ ErrHnd:
         End If
 
         ' The second argument is True for question pictures and False for answer pictures.
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         ' The icon changes only when Load_Picture reports success, so a cancelled or failed load
         ' leaves the icon as it was.
         If bolLoad Then
@@ -344,16 +344,16 @@ ErrHnd:
 
     Private Sub cmdPicA1C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA1C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         ' Same pattern as the question button, for the answer picture; the name uses "A" and
         ' Load_Picture gets False.
         If oleA01Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -362,7 +362,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1A1b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA1C1.Image = Nothing
             cmdPicA1C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -378,15 +378,15 @@ ErrHnd:
 
     Private Sub cmdPicQ2C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ2C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         ' Same pattern for question 2 of category 1, e.g. subject 7 in part one gives "7C1Q2a".
         If oleQ02Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -395,7 +395,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1Q2b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ2C1.Image = Nothing
             cmdPicQ2C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -411,14 +411,14 @@ ErrHnd:
 
     Private Sub cmdPicA2C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA2C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA02Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -427,7 +427,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1A2b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA2C1.Image = Nothing
             cmdPicA2C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -443,14 +443,14 @@ ErrHnd:
 
     Private Sub cmdPicQ3C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ3C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleQ03Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -459,7 +459,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1Q3b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ3C1.Image = Nothing
             cmdPicQ3C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -475,14 +475,14 @@ ErrHnd:
 
     Private Sub cmdPicA3C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA3C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA03Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -491,7 +491,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1A3b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA3C1.Image = Nothing
             cmdPicA3C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -507,14 +507,14 @@ ErrHnd:
 
     Private Sub cmdPicQ4C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ4C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleQ04Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -523,7 +523,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1Q4b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ4C1.Image = Nothing
             cmdPicQ4C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -539,14 +539,14 @@ ErrHnd:
 
     Private Sub cmdPicA4C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA4C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA04Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -555,7 +555,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1A4b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA4C1.Image = Nothing
             cmdPicA4C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -571,14 +571,14 @@ ErrHnd:
 
     Private Sub cmdPicQ5C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ5C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleQ05Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -587,7 +587,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1Q5b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ5C1.Image = Nothing
             cmdPicQ5C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -603,14 +603,14 @@ ErrHnd:
 
     Private Sub cmdPicA5C1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA5C1.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA05Cat01.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -619,7 +619,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C1A5b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA5C1.Image = Nothing
             cmdPicA5C1.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -635,16 +635,16 @@ ErrHnd:
 
     Private Sub cmdPicQ1C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ1C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         ' Category 2 handlers follow the same pattern with "C2" in the name, e.g. subject 12,
         ' question 1, part one gives "12C2Q1a".
         If oleQ01Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -653,7 +653,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2Q1b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ1C2.Image = Nothing
             cmdPicQ1C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -671,14 +671,14 @@ ErrHnd:
         ' Answer pictures of category 2 use "C2A" names, e.g. subject 12, answer 1, part two gives
         ' "12C2A1b".
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA01Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -687,7 +687,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2A1b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA1C2.Image = Nothing
             cmdPicA1C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -703,14 +703,14 @@ ErrHnd:
 
     Private Sub cmdPicQ2C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ2C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleQ02Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -719,7 +719,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2Q2b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ2C2.Image = Nothing
             cmdPicQ2C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -735,14 +735,14 @@ ErrHnd:
 
     Private Sub cmdPicA2C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA2C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA02Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -751,7 +751,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2A2b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA2C2.Image = Nothing
             cmdPicA2C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -767,14 +767,14 @@ ErrHnd:
 
     Private Sub cmdPicQ3C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ3C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleQ03Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -783,7 +783,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2Q3b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ3C2.Image = Nothing
             cmdPicQ3C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -799,14 +799,14 @@ ErrHnd:
 
     Private Sub cmdPicA3C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA3C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA03Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -815,7 +815,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2A3b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA3C2.Image = Nothing
             cmdPicA3C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -831,14 +831,14 @@ ErrHnd:
 
     Private Sub cmdPicQ4C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicQ4C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleQ04Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -847,7 +847,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2Q4b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, True, bolStream)
+        bolLoad = Load_Picture(strPicOne, True, bolAdd)
         If bolLoad Then
             cmdPicQ4C2.Image = Nothing
             cmdPicQ4C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
@@ -863,14 +863,14 @@ ErrHnd:
 
     Private Sub cmdPicA4C2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPicA4C2.Click
         On Error GoTo ErrHnd
-        Dim bolStream, bolLoad As Boolean
+        Dim bolAdd, bolLoad As Boolean
         Dim strIcon, strPicOne As String
 
         If oleA04Cat02.Image Is Nothing Then
-            bolStream = True
+            bolAdd = True
             strIcon = Icon_Path("Left")
         Else
-            bolStream = False
+            bolAdd = False
             strIcon = Icon_Path("Right")
         End If
         If strPartSelect = "a" Then
@@ -879,7 +879,7 @@ ErrHnd:
             strPicOne = lngSubjectID.ToString & "C2A4b"
         End If
 
-        bolLoad = Load_Picture(strPicOne, False, bolStream)
+        bolLoad = Load_Picture(strPicOne, False, bolAdd)
         If bolLoad Then
             cmdPicA4C2.Image = Nothing
             cmdPicA4C2.Image = System.Drawing.Bitmap.FromFile(strIcon)
